@@ -31,6 +31,14 @@ Public Class frmInput
     Private Const CONV_300 = 22
     Private Const CONV_400 = 29
     Private Const CONV_500 = 36
+
+    ''' <summary>
+    ''' Converts the sketch's twips to pixels of Picture1, truncated as the CONV_ constants show:
+    ''' conv(100) = 7, conv(500) = 36.
+    ''' </summary>
+    Private Function conv(ByVal x As Double) As Integer
+        Return Fix(x * IMG_PIXEL / IMG_TWIP)
+    End Function
     '=================================================================================
 
     '================================================================================
@@ -524,7 +532,7 @@ Public Class frmInput
             MyG.DrawString("+l", MyFont, MyBrush, CInt(xR - conv(1200) * Sin(gamma * a) + conv(SENS_R)), CInt(yR - conv(1000) * Cos(gamma * a) - conv(L_MAX)))
 
             'cf. f.h センサの上座標一致.
-            MyG.DrawLine(myPen4, SensorHigh.x2, SensorHigh.y2, SensorHigh.x2 + 8 * 100 * Cos(gamma * a), SensorHigh.y2 - 8 * 100 * Sin(gamma * a))
+            MyG.DrawLine(myPen4, SensorHigh.x2, SensorHigh.y2, CSng(SensorHigh.x2 + 8 * 100 * Cos(gamma * a)), CSng(SensorHigh.y2 - 8 * 100 * Sin(gamma * a)))
             fx0 = X0 + conv(800) * Cos(gamma * a)
             fy0 = Y0 - conv(800) * Sin(gamma * a)
             'cf. f.h の計測長さ表示

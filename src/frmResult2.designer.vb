@@ -198,7 +198,7 @@ Partial Class frmResult2
         Me.lblB8.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblB8.Location = New System.Drawing.Point(596, 338)
         Me.lblB8.Name = "lblB8"
-        Me.lblB8.Size = New System.Drawing.Size(49, 15)
+        Me.lblB8.Size = New System.Drawing.Size(49, 16)
         Me.lblB8.TabIndex = 230
         Me.lblB8.Text = "99.9"
         Me.lblB8.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -208,7 +208,7 @@ Partial Class frmResult2
         Me.lblE8.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblE8.Location = New System.Drawing.Point(516, 338)
         Me.lblE8.Name = "lblE8"
-        Me.lblE8.Size = New System.Drawing.Size(57, 15)
+        Me.lblE8.Size = New System.Drawing.Size(57, 16)
         Me.lblE8.TabIndex = 229
         Me.lblE8.Text = "999.99"
         Me.lblE8.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -218,7 +218,7 @@ Partial Class frmResult2
         Me.lblF1F3_8.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF1F3_8.Location = New System.Drawing.Point(424, 338)
         Me.lblF1F3_8.Name = "lblF1F3_8"
-        Me.lblF1F3_8.Size = New System.Drawing.Size(61, 15)
+        Me.lblF1F3_8.Size = New System.Drawing.Size(61, 16)
         Me.lblF1F3_8.TabIndex = 227
         Me.lblF1F3_8.Text = "99.9"
         Me.lblF1F3_8.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -228,7 +228,7 @@ Partial Class frmResult2
         Me.lblF1F2_8.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF1F2_8.Location = New System.Drawing.Point(346, 338)
         Me.lblF1F2_8.Name = "lblF1F2_8"
-        Me.lblF1F2_8.Size = New System.Drawing.Size(58, 15)
+        Me.lblF1F2_8.Size = New System.Drawing.Size(58, 16)
         Me.lblF1F2_8.TabIndex = 226
         Me.lblF1F2_8.Text = "99.9"
         Me.lblF1F2_8.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -238,7 +238,7 @@ Partial Class frmResult2
         Me.lblF3_8.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF3_8.Location = New System.Drawing.Point(271, 338)
         Me.lblF3_8.Name = "lblF3_8"
-        Me.lblF3_8.Size = New System.Drawing.Size(54, 15)
+        Me.lblF3_8.Size = New System.Drawing.Size(54, 16)
         Me.lblF3_8.TabIndex = 225
         Me.lblF3_8.Text = "99.9"
         Me.lblF3_8.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -248,7 +248,7 @@ Partial Class frmResult2
         Me.lblF2_8.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF2_8.Location = New System.Drawing.Point(191, 338)
         Me.lblF2_8.Name = "lblF2_8"
-        Me.lblF2_8.Size = New System.Drawing.Size(55, 15)
+        Me.lblF2_8.Size = New System.Drawing.Size(55, 16)
         Me.lblF2_8.TabIndex = 224
         Me.lblF2_8.Text = "999.9"
         Me.lblF2_8.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -258,7 +258,7 @@ Partial Class frmResult2
         Me.lblF1_8.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF1_8.Location = New System.Drawing.Point(99, 338)
         Me.lblF1_8.Name = "lblF1_8"
-        Me.lblF1_8.Size = New System.Drawing.Size(61, 15)
+        Me.lblF1_8.Size = New System.Drawing.Size(61, 16)
         Me.lblF1_8.TabIndex = 223
         Me.lblF1_8.Text = "999.9"
         Me.lblF1_8.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -278,7 +278,7 @@ Partial Class frmResult2
         Me.lblB7.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblB7.Location = New System.Drawing.Point(596, 306)
         Me.lblB7.Name = "lblB7"
-        Me.lblB7.Size = New System.Drawing.Size(49, 15)
+        Me.lblB7.Size = New System.Drawing.Size(49, 16)
         Me.lblB7.TabIndex = 220
         Me.lblB7.Text = "99.9"
         Me.lblB7.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -288,7 +288,7 @@ Partial Class frmResult2
         Me.lblE7.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblE7.Location = New System.Drawing.Point(516, 306)
         Me.lblE7.Name = "lblE7"
-        Me.lblE7.Size = New System.Drawing.Size(57, 15)
+        Me.lblE7.Size = New System.Drawing.Size(57, 16)
         Me.lblE7.TabIndex = 219
         Me.lblE7.Text = "999.99"
         Me.lblE7.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -298,7 +298,7 @@ Partial Class frmResult2
         Me.lblF1F3_7.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF1F3_7.Location = New System.Drawing.Point(424, 306)
         Me.lblF1F3_7.Name = "lblF1F3_7"
-        Me.lblF1F3_7.Size = New System.Drawing.Size(61, 15)
+        Me.lblF1F3_7.Size = New System.Drawing.Size(61, 16)
         Me.lblF1F3_7.TabIndex = 217
         Me.lblF1F3_7.Text = "99.9"
         Me.lblF1F3_7.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -308,7 +308,7 @@ Partial Class frmResult2
         Me.lblF1F2_7.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF1F2_7.Location = New System.Drawing.Point(346, 306)
         Me.lblF1F2_7.Name = "lblF1F2_7"
-        Me.lblF1F2_7.Size = New System.Drawing.Size(58, 15)
+        Me.lblF1F2_7.Size = New System.Drawing.Size(58, 16)
         Me.lblF1F2_7.TabIndex = 216
         Me.lblF1F2_7.Text = "99.9"
         Me.lblF1F2_7.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -318,7 +318,7 @@ Partial Class frmResult2
         Me.lblF3_7.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF3_7.Location = New System.Drawing.Point(271, 306)
         Me.lblF3_7.Name = "lblF3_7"
-        Me.lblF3_7.Size = New System.Drawing.Size(54, 15)
+        Me.lblF3_7.Size = New System.Drawing.Size(54, 16)
         Me.lblF3_7.TabIndex = 215
         Me.lblF3_7.Text = "99.9"
         Me.lblF3_7.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -328,7 +328,7 @@ Partial Class frmResult2
         Me.lblF2_7.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF2_7.Location = New System.Drawing.Point(191, 306)
         Me.lblF2_7.Name = "lblF2_7"
-        Me.lblF2_7.Size = New System.Drawing.Size(55, 15)
+        Me.lblF2_7.Size = New System.Drawing.Size(55, 16)
         Me.lblF2_7.TabIndex = 214
         Me.lblF2_7.Text = "999.9"
         Me.lblF2_7.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -338,7 +338,7 @@ Partial Class frmResult2
         Me.lblF1_7.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF1_7.Location = New System.Drawing.Point(99, 306)
         Me.lblF1_7.Name = "lblF1_7"
-        Me.lblF1_7.Size = New System.Drawing.Size(61, 15)
+        Me.lblF1_7.Size = New System.Drawing.Size(61, 16)
         Me.lblF1_7.TabIndex = 213
         Me.lblF1_7.Text = "999.9"
         Me.lblF1_7.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -358,7 +358,7 @@ Partial Class frmResult2
         Me.lblB6.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblB6.Location = New System.Drawing.Point(596, 274)
         Me.lblB6.Name = "lblB6"
-        Me.lblB6.Size = New System.Drawing.Size(49, 15)
+        Me.lblB6.Size = New System.Drawing.Size(49, 16)
         Me.lblB6.TabIndex = 210
         Me.lblB6.Text = "99.9"
         Me.lblB6.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -368,7 +368,7 @@ Partial Class frmResult2
         Me.lblE6.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblE6.Location = New System.Drawing.Point(516, 274)
         Me.lblE6.Name = "lblE6"
-        Me.lblE6.Size = New System.Drawing.Size(57, 15)
+        Me.lblE6.Size = New System.Drawing.Size(57, 16)
         Me.lblE6.TabIndex = 209
         Me.lblE6.Text = "999.99"
         Me.lblE6.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -378,7 +378,7 @@ Partial Class frmResult2
         Me.lblF1F3_6.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF1F3_6.Location = New System.Drawing.Point(424, 274)
         Me.lblF1F3_6.Name = "lblF1F3_6"
-        Me.lblF1F3_6.Size = New System.Drawing.Size(61, 15)
+        Me.lblF1F3_6.Size = New System.Drawing.Size(61, 16)
         Me.lblF1F3_6.TabIndex = 207
         Me.lblF1F3_6.Text = "99.9"
         Me.lblF1F3_6.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -388,7 +388,7 @@ Partial Class frmResult2
         Me.lblF1F2_6.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF1F2_6.Location = New System.Drawing.Point(346, 274)
         Me.lblF1F2_6.Name = "lblF1F2_6"
-        Me.lblF1F2_6.Size = New System.Drawing.Size(58, 15)
+        Me.lblF1F2_6.Size = New System.Drawing.Size(58, 16)
         Me.lblF1F2_6.TabIndex = 206
         Me.lblF1F2_6.Text = "99.9"
         Me.lblF1F2_6.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -398,7 +398,7 @@ Partial Class frmResult2
         Me.lblF3_6.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF3_6.Location = New System.Drawing.Point(271, 274)
         Me.lblF3_6.Name = "lblF3_6"
-        Me.lblF3_6.Size = New System.Drawing.Size(54, 15)
+        Me.lblF3_6.Size = New System.Drawing.Size(54, 16)
         Me.lblF3_6.TabIndex = 205
         Me.lblF3_6.Text = "99.9"
         Me.lblF3_6.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -408,7 +408,7 @@ Partial Class frmResult2
         Me.lblF2_6.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF2_6.Location = New System.Drawing.Point(191, 274)
         Me.lblF2_6.Name = "lblF2_6"
-        Me.lblF2_6.Size = New System.Drawing.Size(55, 15)
+        Me.lblF2_6.Size = New System.Drawing.Size(55, 16)
         Me.lblF2_6.TabIndex = 204
         Me.lblF2_6.Text = "999.9"
         Me.lblF2_6.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -418,7 +418,7 @@ Partial Class frmResult2
         Me.lblF1_6.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF1_6.Location = New System.Drawing.Point(99, 274)
         Me.lblF1_6.Name = "lblF1_6"
-        Me.lblF1_6.Size = New System.Drawing.Size(61, 15)
+        Me.lblF1_6.Size = New System.Drawing.Size(61, 16)
         Me.lblF1_6.TabIndex = 203
         Me.lblF1_6.Text = "999.9"
         Me.lblF1_6.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -438,7 +438,7 @@ Partial Class frmResult2
         Me.lblB5.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblB5.Location = New System.Drawing.Point(596, 242)
         Me.lblB5.Name = "lblB5"
-        Me.lblB5.Size = New System.Drawing.Size(49, 15)
+        Me.lblB5.Size = New System.Drawing.Size(49, 16)
         Me.lblB5.TabIndex = 200
         Me.lblB5.Text = "99.9"
         Me.lblB5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -448,7 +448,7 @@ Partial Class frmResult2
         Me.lblE5.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblE5.Location = New System.Drawing.Point(516, 242)
         Me.lblE5.Name = "lblE5"
-        Me.lblE5.Size = New System.Drawing.Size(57, 15)
+        Me.lblE5.Size = New System.Drawing.Size(57, 16)
         Me.lblE5.TabIndex = 199
         Me.lblE5.Text = "999.99"
         Me.lblE5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -458,7 +458,7 @@ Partial Class frmResult2
         Me.lblF1F3_5.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF1F3_5.Location = New System.Drawing.Point(424, 242)
         Me.lblF1F3_5.Name = "lblF1F3_5"
-        Me.lblF1F3_5.Size = New System.Drawing.Size(61, 15)
+        Me.lblF1F3_5.Size = New System.Drawing.Size(61, 16)
         Me.lblF1F3_5.TabIndex = 197
         Me.lblF1F3_5.Text = "99.9"
         Me.lblF1F3_5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -468,7 +468,7 @@ Partial Class frmResult2
         Me.lblF1F2_5.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF1F2_5.Location = New System.Drawing.Point(346, 242)
         Me.lblF1F2_5.Name = "lblF1F2_5"
-        Me.lblF1F2_5.Size = New System.Drawing.Size(58, 15)
+        Me.lblF1F2_5.Size = New System.Drawing.Size(58, 16)
         Me.lblF1F2_5.TabIndex = 196
         Me.lblF1F2_5.Text = "99.9"
         Me.lblF1F2_5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -478,7 +478,7 @@ Partial Class frmResult2
         Me.lblF3_5.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF3_5.Location = New System.Drawing.Point(271, 242)
         Me.lblF3_5.Name = "lblF3_5"
-        Me.lblF3_5.Size = New System.Drawing.Size(54, 15)
+        Me.lblF3_5.Size = New System.Drawing.Size(54, 16)
         Me.lblF3_5.TabIndex = 195
         Me.lblF3_5.Text = "99.9"
         Me.lblF3_5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -488,7 +488,7 @@ Partial Class frmResult2
         Me.lblF2_5.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF2_5.Location = New System.Drawing.Point(191, 242)
         Me.lblF2_5.Name = "lblF2_5"
-        Me.lblF2_5.Size = New System.Drawing.Size(55, 15)
+        Me.lblF2_5.Size = New System.Drawing.Size(55, 16)
         Me.lblF2_5.TabIndex = 194
         Me.lblF2_5.Text = "999.9"
         Me.lblF2_5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -498,7 +498,7 @@ Partial Class frmResult2
         Me.lblF1_5.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF1_5.Location = New System.Drawing.Point(99, 242)
         Me.lblF1_5.Name = "lblF1_5"
-        Me.lblF1_5.Size = New System.Drawing.Size(61, 15)
+        Me.lblF1_5.Size = New System.Drawing.Size(61, 16)
         Me.lblF1_5.TabIndex = 193
         Me.lblF1_5.Text = "999.9"
         Me.lblF1_5.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -518,7 +518,7 @@ Partial Class frmResult2
         Me.lblB4.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblB4.Location = New System.Drawing.Point(596, 210)
         Me.lblB4.Name = "lblB4"
-        Me.lblB4.Size = New System.Drawing.Size(49, 15)
+        Me.lblB4.Size = New System.Drawing.Size(49, 16)
         Me.lblB4.TabIndex = 190
         Me.lblB4.Text = "99.9"
         Me.lblB4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -528,7 +528,7 @@ Partial Class frmResult2
         Me.lblE4.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblE4.Location = New System.Drawing.Point(516, 210)
         Me.lblE4.Name = "lblE4"
-        Me.lblE4.Size = New System.Drawing.Size(57, 15)
+        Me.lblE4.Size = New System.Drawing.Size(57, 16)
         Me.lblE4.TabIndex = 189
         Me.lblE4.Text = "999.99"
         Me.lblE4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -538,7 +538,7 @@ Partial Class frmResult2
         Me.lblF1F3_4.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF1F3_4.Location = New System.Drawing.Point(424, 210)
         Me.lblF1F3_4.Name = "lblF1F3_4"
-        Me.lblF1F3_4.Size = New System.Drawing.Size(61, 15)
+        Me.lblF1F3_4.Size = New System.Drawing.Size(61, 16)
         Me.lblF1F3_4.TabIndex = 187
         Me.lblF1F3_4.Text = "99.9"
         Me.lblF1F3_4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -548,7 +548,7 @@ Partial Class frmResult2
         Me.lblF1F2_4.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF1F2_4.Location = New System.Drawing.Point(346, 210)
         Me.lblF1F2_4.Name = "lblF1F2_4"
-        Me.lblF1F2_4.Size = New System.Drawing.Size(58, 15)
+        Me.lblF1F2_4.Size = New System.Drawing.Size(58, 16)
         Me.lblF1F2_4.TabIndex = 186
         Me.lblF1F2_4.Text = "99.9"
         Me.lblF1F2_4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -558,7 +558,7 @@ Partial Class frmResult2
         Me.lblF3_4.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF3_4.Location = New System.Drawing.Point(271, 210)
         Me.lblF3_4.Name = "lblF3_4"
-        Me.lblF3_4.Size = New System.Drawing.Size(54, 15)
+        Me.lblF3_4.Size = New System.Drawing.Size(54, 16)
         Me.lblF3_4.TabIndex = 185
         Me.lblF3_4.Text = "99.9"
         Me.lblF3_4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -568,7 +568,7 @@ Partial Class frmResult2
         Me.lblF2_4.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF2_4.Location = New System.Drawing.Point(191, 210)
         Me.lblF2_4.Name = "lblF2_4"
-        Me.lblF2_4.Size = New System.Drawing.Size(55, 15)
+        Me.lblF2_4.Size = New System.Drawing.Size(55, 16)
         Me.lblF2_4.TabIndex = 184
         Me.lblF2_4.Text = "999.9"
         Me.lblF2_4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -578,7 +578,7 @@ Partial Class frmResult2
         Me.lblF1_4.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF1_4.Location = New System.Drawing.Point(99, 210)
         Me.lblF1_4.Name = "lblF1_4"
-        Me.lblF1_4.Size = New System.Drawing.Size(61, 15)
+        Me.lblF1_4.Size = New System.Drawing.Size(61, 16)
         Me.lblF1_4.TabIndex = 183
         Me.lblF1_4.Text = "999.9"
         Me.lblF1_4.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -598,7 +598,7 @@ Partial Class frmResult2
         Me.lblB3.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblB3.Location = New System.Drawing.Point(596, 178)
         Me.lblB3.Name = "lblB3"
-        Me.lblB3.Size = New System.Drawing.Size(49, 15)
+        Me.lblB3.Size = New System.Drawing.Size(49, 16)
         Me.lblB3.TabIndex = 180
         Me.lblB3.Text = "99.9"
         Me.lblB3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -608,7 +608,7 @@ Partial Class frmResult2
         Me.lblE3.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblE3.Location = New System.Drawing.Point(516, 178)
         Me.lblE3.Name = "lblE3"
-        Me.lblE3.Size = New System.Drawing.Size(57, 15)
+        Me.lblE3.Size = New System.Drawing.Size(57, 16)
         Me.lblE3.TabIndex = 179
         Me.lblE3.Text = "999.99"
         Me.lblE3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -618,7 +618,7 @@ Partial Class frmResult2
         Me.lblF1F3_3.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF1F3_3.Location = New System.Drawing.Point(424, 178)
         Me.lblF1F3_3.Name = "lblF1F3_3"
-        Me.lblF1F3_3.Size = New System.Drawing.Size(61, 15)
+        Me.lblF1F3_3.Size = New System.Drawing.Size(61, 16)
         Me.lblF1F3_3.TabIndex = 177
         Me.lblF1F3_3.Text = "99.9"
         Me.lblF1F3_3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -628,7 +628,7 @@ Partial Class frmResult2
         Me.lblF1F2_3.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF1F2_3.Location = New System.Drawing.Point(346, 178)
         Me.lblF1F2_3.Name = "lblF1F2_3"
-        Me.lblF1F2_3.Size = New System.Drawing.Size(58, 15)
+        Me.lblF1F2_3.Size = New System.Drawing.Size(58, 16)
         Me.lblF1F2_3.TabIndex = 176
         Me.lblF1F2_3.Text = "99.9"
         Me.lblF1F2_3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -638,7 +638,7 @@ Partial Class frmResult2
         Me.lblF3_3.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF3_3.Location = New System.Drawing.Point(271, 178)
         Me.lblF3_3.Name = "lblF3_3"
-        Me.lblF3_3.Size = New System.Drawing.Size(54, 15)
+        Me.lblF3_3.Size = New System.Drawing.Size(54, 16)
         Me.lblF3_3.TabIndex = 175
         Me.lblF3_3.Text = "99.9"
         Me.lblF3_3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -648,7 +648,7 @@ Partial Class frmResult2
         Me.lblF2_3.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF2_3.Location = New System.Drawing.Point(191, 178)
         Me.lblF2_3.Name = "lblF2_3"
-        Me.lblF2_3.Size = New System.Drawing.Size(55, 15)
+        Me.lblF2_3.Size = New System.Drawing.Size(55, 16)
         Me.lblF2_3.TabIndex = 174
         Me.lblF2_3.Text = "999.9"
         Me.lblF2_3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -658,7 +658,7 @@ Partial Class frmResult2
         Me.lblF1_3.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF1_3.Location = New System.Drawing.Point(99, 178)
         Me.lblF1_3.Name = "lblF1_3"
-        Me.lblF1_3.Size = New System.Drawing.Size(61, 15)
+        Me.lblF1_3.Size = New System.Drawing.Size(61, 16)
         Me.lblF1_3.TabIndex = 173
         Me.lblF1_3.Text = "999.9"
         Me.lblF1_3.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -678,7 +678,7 @@ Partial Class frmResult2
         Me.lblB2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblB2.Location = New System.Drawing.Point(596, 146)
         Me.lblB2.Name = "lblB2"
-        Me.lblB2.Size = New System.Drawing.Size(49, 15)
+        Me.lblB2.Size = New System.Drawing.Size(49, 16)
         Me.lblB2.TabIndex = 170
         Me.lblB2.Text = "99.9"
         Me.lblB2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -688,7 +688,7 @@ Partial Class frmResult2
         Me.lblE2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblE2.Location = New System.Drawing.Point(516, 146)
         Me.lblE2.Name = "lblE2"
-        Me.lblE2.Size = New System.Drawing.Size(57, 15)
+        Me.lblE2.Size = New System.Drawing.Size(57, 16)
         Me.lblE2.TabIndex = 169
         Me.lblE2.Text = "999.99"
         Me.lblE2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -698,7 +698,7 @@ Partial Class frmResult2
         Me.lblF1F3_2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF1F3_2.Location = New System.Drawing.Point(424, 146)
         Me.lblF1F3_2.Name = "lblF1F3_2"
-        Me.lblF1F3_2.Size = New System.Drawing.Size(61, 15)
+        Me.lblF1F3_2.Size = New System.Drawing.Size(61, 16)
         Me.lblF1F3_2.TabIndex = 167
         Me.lblF1F3_2.Text = "99.9"
         Me.lblF1F3_2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -708,7 +708,7 @@ Partial Class frmResult2
         Me.lblF1F2_2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF1F2_2.Location = New System.Drawing.Point(346, 146)
         Me.lblF1F2_2.Name = "lblF1F2_2"
-        Me.lblF1F2_2.Size = New System.Drawing.Size(58, 15)
+        Me.lblF1F2_2.Size = New System.Drawing.Size(58, 16)
         Me.lblF1F2_2.TabIndex = 166
         Me.lblF1F2_2.Text = "99.9"
         Me.lblF1F2_2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -718,7 +718,7 @@ Partial Class frmResult2
         Me.lblF3_2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF3_2.Location = New System.Drawing.Point(271, 146)
         Me.lblF3_2.Name = "lblF3_2"
-        Me.lblF3_2.Size = New System.Drawing.Size(54, 15)
+        Me.lblF3_2.Size = New System.Drawing.Size(54, 16)
         Me.lblF3_2.TabIndex = 165
         Me.lblF3_2.Text = "99.9"
         Me.lblF3_2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -728,7 +728,7 @@ Partial Class frmResult2
         Me.lblF2_2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF2_2.Location = New System.Drawing.Point(191, 146)
         Me.lblF2_2.Name = "lblF2_2"
-        Me.lblF2_2.Size = New System.Drawing.Size(55, 15)
+        Me.lblF2_2.Size = New System.Drawing.Size(55, 16)
         Me.lblF2_2.TabIndex = 164
         Me.lblF2_2.Text = "999.9"
         Me.lblF2_2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -738,7 +738,7 @@ Partial Class frmResult2
         Me.lblF1_2.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF1_2.Location = New System.Drawing.Point(99, 146)
         Me.lblF1_2.Name = "lblF1_2"
-        Me.lblF1_2.Size = New System.Drawing.Size(61, 15)
+        Me.lblF1_2.Size = New System.Drawing.Size(61, 16)
         Me.lblF1_2.TabIndex = 163
         Me.lblF1_2.Text = "999.9"
         Me.lblF1_2.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -758,7 +758,7 @@ Partial Class frmResult2
         Me.lblB1.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblB1.Location = New System.Drawing.Point(596, 114)
         Me.lblB1.Name = "lblB1"
-        Me.lblB1.Size = New System.Drawing.Size(49, 15)
+        Me.lblB1.Size = New System.Drawing.Size(49, 16)
         Me.lblB1.TabIndex = 160
         Me.lblB1.Text = "99.9"
         Me.lblB1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -768,7 +768,7 @@ Partial Class frmResult2
         Me.lblE1.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblE1.Location = New System.Drawing.Point(516, 114)
         Me.lblE1.Name = "lblE1"
-        Me.lblE1.Size = New System.Drawing.Size(57, 15)
+        Me.lblE1.Size = New System.Drawing.Size(57, 16)
         Me.lblE1.TabIndex = 159
         Me.lblE1.Text = "999.99"
         Me.lblE1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -778,7 +778,7 @@ Partial Class frmResult2
         Me.lblF1F3_1.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF1F3_1.Location = New System.Drawing.Point(424, 114)
         Me.lblF1F3_1.Name = "lblF1F3_1"
-        Me.lblF1F3_1.Size = New System.Drawing.Size(61, 15)
+        Me.lblF1F3_1.Size = New System.Drawing.Size(61, 16)
         Me.lblF1F3_1.TabIndex = 157
         Me.lblF1F3_1.Text = "99.9"
         Me.lblF1F3_1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -788,7 +788,7 @@ Partial Class frmResult2
         Me.lblF1F2_1.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF1F2_1.Location = New System.Drawing.Point(346, 114)
         Me.lblF1F2_1.Name = "lblF1F2_1"
-        Me.lblF1F2_1.Size = New System.Drawing.Size(58, 15)
+        Me.lblF1F2_1.Size = New System.Drawing.Size(58, 16)
         Me.lblF1F2_1.TabIndex = 156
         Me.lblF1F2_1.Text = "99.9"
         Me.lblF1F2_1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -798,7 +798,7 @@ Partial Class frmResult2
         Me.lblF3_1.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF3_1.Location = New System.Drawing.Point(271, 114)
         Me.lblF3_1.Name = "lblF3_1"
-        Me.lblF3_1.Size = New System.Drawing.Size(54, 15)
+        Me.lblF3_1.Size = New System.Drawing.Size(54, 16)
         Me.lblF3_1.TabIndex = 155
         Me.lblF3_1.Text = "99.9"
         Me.lblF3_1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -808,7 +808,7 @@ Partial Class frmResult2
         Me.lblF2_1.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF2_1.Location = New System.Drawing.Point(191, 114)
         Me.lblF2_1.Name = "lblF2_1"
-        Me.lblF2_1.Size = New System.Drawing.Size(55, 15)
+        Me.lblF2_1.Size = New System.Drawing.Size(55, 16)
         Me.lblF2_1.TabIndex = 154
         Me.lblF2_1.Text = "999.9"
         Me.lblF2_1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -818,7 +818,7 @@ Partial Class frmResult2
         Me.lblF1_1.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF1_1.Location = New System.Drawing.Point(99, 114)
         Me.lblF1_1.Name = "lblF1_1"
-        Me.lblF1_1.Size = New System.Drawing.Size(61, 15)
+        Me.lblF1_1.Size = New System.Drawing.Size(61, 16)
         Me.lblF1_1.TabIndex = 153
         Me.lblF1_1.Text = "999.9"
         Me.lblF1_1.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -838,7 +838,7 @@ Partial Class frmResult2
         Me.Label27.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label27.Location = New System.Drawing.Point(428, 43)
         Me.Label27.Name = "Label27"
-        Me.Label27.Size = New System.Drawing.Size(72, 15)
+        Me.Label27.Size = New System.Drawing.Size(72, 16)
         Me.Label27.TabIndex = 142
         Me.Label27.Text = "F1/F3"
         Me.Label27.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -848,7 +848,7 @@ Partial Class frmResult2
         Me.Label22.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label22.Location = New System.Drawing.Point(272, 50)
         Me.Label22.Name = "Label22"
-        Me.Label22.Size = New System.Drawing.Size(55, 15)
+        Me.Label22.Size = New System.Drawing.Size(55, 16)
         Me.Label22.TabIndex = 140
         Me.Label22.Text = "F3[Hz]"
         Me.Label22.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -858,7 +858,7 @@ Partial Class frmResult2
         Me.Label23.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label23.Location = New System.Drawing.Point(195, 50)
         Me.Label23.Name = "Label23"
-        Me.Label23.Size = New System.Drawing.Size(55, 15)
+        Me.Label23.Size = New System.Drawing.Size(55, 16)
         Me.Label23.TabIndex = 139
         Me.Label23.Text = "F2[Hz]"
         Me.Label23.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -868,7 +868,7 @@ Partial Class frmResult2
         Me.Label18.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label18.Location = New System.Drawing.Point(346, 43)
         Me.Label18.Name = "Label18"
-        Me.Label18.Size = New System.Drawing.Size(72, 15)
+        Me.Label18.Size = New System.Drawing.Size(72, 16)
         Me.Label18.TabIndex = 138
         Me.Label18.Text = "F1/F2"
         Me.Label18.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -878,7 +878,7 @@ Partial Class frmResult2
         Me.Label19.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label19.Location = New System.Drawing.Point(266, 31)
         Me.Label19.Name = "Label19"
-        Me.Label19.Size = New System.Drawing.Size(72, 15)
+        Me.Label19.Size = New System.Drawing.Size(72, 16)
         Me.Label19.TabIndex = 137
         Me.Label19.Text = "片方検出"
         Me.Label19.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -888,7 +888,7 @@ Partial Class frmResult2
         Me.Label20.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label20.Location = New System.Drawing.Point(187, 31)
         Me.Label20.Name = "Label20"
-        Me.Label20.Size = New System.Drawing.Size(72, 15)
+        Me.Label20.Size = New System.Drawing.Size(72, 16)
         Me.Label20.TabIndex = 136
         Me.Label20.Text = "両方検出"
         Me.Label20.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -920,7 +920,7 @@ Partial Class frmResult2
         Me.Label11.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label11.Location = New System.Drawing.Point(93, 16)
         Me.Label11.Name = "Label11"
-        Me.Label11.Size = New System.Drawing.Size(87, 15)
+        Me.Label11.Size = New System.Drawing.Size(87, 16)
         Me.Label11.TabIndex = 129
         Me.Label11.Text = "励振周波数"
         Me.Label11.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -930,7 +930,7 @@ Partial Class frmResult2
         Me.lblB0.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblB0.Location = New System.Drawing.Point(596, 82)
         Me.lblB0.Name = "lblB0"
-        Me.lblB0.Size = New System.Drawing.Size(49, 15)
+        Me.lblB0.Size = New System.Drawing.Size(49, 16)
         Me.lblB0.TabIndex = 128
         Me.lblB0.Text = "99.9"
         Me.lblB0.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -940,7 +940,7 @@ Partial Class frmResult2
         Me.lblE0.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblE0.Location = New System.Drawing.Point(516, 82)
         Me.lblE0.Name = "lblE0"
-        Me.lblE0.Size = New System.Drawing.Size(57, 15)
+        Me.lblE0.Size = New System.Drawing.Size(57, 16)
         Me.lblE0.TabIndex = 127
         Me.lblE0.Text = "999.99"
         Me.lblE0.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -950,7 +950,7 @@ Partial Class frmResult2
         Me.lblF1F3_0.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF1F3_0.Location = New System.Drawing.Point(424, 82)
         Me.lblF1F3_0.Name = "lblF1F3_0"
-        Me.lblF1F3_0.Size = New System.Drawing.Size(61, 15)
+        Me.lblF1F3_0.Size = New System.Drawing.Size(61, 16)
         Me.lblF1F3_0.TabIndex = 125
         Me.lblF1F3_0.Text = "99.9"
         Me.lblF1F3_0.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -960,7 +960,7 @@ Partial Class frmResult2
         Me.lblF1F2_0.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF1F2_0.Location = New System.Drawing.Point(346, 82)
         Me.lblF1F2_0.Name = "lblF1F2_0"
-        Me.lblF1F2_0.Size = New System.Drawing.Size(58, 15)
+        Me.lblF1F2_0.Size = New System.Drawing.Size(58, 16)
         Me.lblF1F2_0.TabIndex = 124
         Me.lblF1F2_0.Text = "99.9"
         Me.lblF1F2_0.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -970,7 +970,7 @@ Partial Class frmResult2
         Me.lblF3_0.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF3_0.Location = New System.Drawing.Point(271, 82)
         Me.lblF3_0.Name = "lblF3_0"
-        Me.lblF3_0.Size = New System.Drawing.Size(54, 15)
+        Me.lblF3_0.Size = New System.Drawing.Size(54, 16)
         Me.lblF3_0.TabIndex = 123
         Me.lblF3_0.Text = "99.9"
         Me.lblF3_0.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -980,7 +980,7 @@ Partial Class frmResult2
         Me.lblF2_0.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF2_0.Location = New System.Drawing.Point(191, 82)
         Me.lblF2_0.Name = "lblF2_0"
-        Me.lblF2_0.Size = New System.Drawing.Size(55, 15)
+        Me.lblF2_0.Size = New System.Drawing.Size(55, 16)
         Me.lblF2_0.TabIndex = 122
         Me.lblF2_0.Text = "999.9"
         Me.lblF2_0.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -990,7 +990,7 @@ Partial Class frmResult2
         Me.lblF1_0.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.lblF1_0.Location = New System.Drawing.Point(99, 82)
         Me.lblF1_0.Name = "lblF1_0"
-        Me.lblF1_0.Size = New System.Drawing.Size(61, 15)
+        Me.lblF1_0.Size = New System.Drawing.Size(61, 16)
         Me.lblF1_0.TabIndex = 121
         Me.lblF1_0.Text = "999.9"
         Me.lblF1_0.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1195,7 +1195,7 @@ Partial Class frmResult2
         Me.Label13.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label13.Location = New System.Drawing.Point(108, 42)
         Me.Label13.Name = "Label13"
-        Me.Label13.Size = New System.Drawing.Size(55, 15)
+        Me.Label13.Size = New System.Drawing.Size(55, 16)
         Me.Label13.TabIndex = 131
         Me.Label13.Text = "F1[Hz]"
         Me.Label13.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1205,7 +1205,7 @@ Partial Class frmResult2
         Me.Label1.Font = New System.Drawing.Font("ＭＳ ゴシック", 10.0!)
         Me.Label1.Location = New System.Drawing.Point(512, 42)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(63, 15)
+        Me.Label1.Size = New System.Drawing.Size(63, 16)
         Me.Label1.TabIndex = 239
         Me.Label1.Text = "ε[μｍ]"
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -1226,7 +1226,7 @@ Partial Class frmResult2
         Me.Label3.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label3.Location = New System.Drawing.Point(586, 42)
         Me.Label3.Name = "Label3"
-        Me.Label3.Size = New System.Drawing.Size(71, 15)
+        Me.Label3.Size = New System.Drawing.Size(71, 16)
         Me.Label3.TabIndex = 241
         Me.Label3.Text = "ΔF[kgf]"
         Me.Label3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
