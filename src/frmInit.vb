@@ -21,10 +21,11 @@ Public Class frmInit
     End Sub
 
     ''' <summary>
-    ''' Quits the whole program, so no unit is chosen.
+    ''' Quits the whole program, so no unit is chosen. End, since under Mono the quit message of
+    ''' Application.Exit ends only this dialog's loop and leaves the program running.
     ''' </summary>
     Private Sub cmdExit_Click(sender As Object, e As EventArgs) Handles cmdExit.Click
-        Application.Exit()
+        End
     End Sub
 
 End Class
