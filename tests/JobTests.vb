@@ -122,9 +122,7 @@ Public Class JobTests
     <Fact>
     Public Sub ResultScreen1_ShowsValuesChecksAndFrames()
         Ui.Run(Sub()
-                   Dim f As frmInput = Ui.OpenInput()
-                   Ui.Fill(f, Ui.Example)
-                   Ui.Dismiss(f.cmdResult)
+                   Dim f As frmInput = Ui.SelectExample()
                    Dim r As frmResult1 = ZenviVo.My.MyProject.Forms.frmResult1
                    Assert.Equal("選定結果1（標準型）", r.Text)
                    Assert.Equal("1 MB05B", r.lblName0.Text)
@@ -143,9 +141,7 @@ Public Class JobTests
     <Fact>
     Public Sub ResultScreen2_ChecksRatiosAndReturnClosesBoth()
         Ui.Run(Sub()
-                   Dim f As frmInput = Ui.OpenInput()
-                   Ui.Fill(f, Ui.Example)
-                   Ui.Dismiss(f.cmdResult)
+                   Dim f As frmInput = Ui.SelectExample()
                    Dim r1 As frmResult1 = ZenviVo.My.MyProject.Forms.frmResult1
                    Dim r2 As frmResult2 = ZenviVo.My.MyProject.Forms.frmResult2
                    Assert.Equal(Format(g_F1(0) / g_F2(0), "0.00"), r2.lblF1F2_0.Text)

@@ -84,9 +84,7 @@ Public Class RuleTests
     <Fact>
     Public Sub SensorType_SelectsTableAndHidesRowNineForType2()
         Ui.Run(Sub()
-                   Dim f As frmInput = Ui.OpenInput()
-                   Ui.Fill(f, Ui.Example)
-                   Ui.Dismiss(f.cmdResult)
+                   Dim f As frmInput = Ui.SelectExample()
                    Dim ft As Double = g_Ft(0)
                    f.ComboBox1.SelectedIndex = 2
                    Ui.Dismiss(f.cmdResult)
@@ -102,9 +100,7 @@ Public Class RuleTests
     <Fact>
     Public Sub UnitN_TensionInNewtonsAndLoadsShownInNewtons()
         Ui.Run(Sub()
-                   Dim f As frmInput = Ui.OpenInput()
-                   Ui.Fill(f, Ui.Example)
-                   Ui.Dismiss(f.cmdResult)
+                   Dim f As frmInput = Ui.SelectExample()
                    Dim ft As Double = g_Ft(0)
                    g_Tani = 1
                    f.txtInput(0).Text = "196"

@@ -45,6 +45,16 @@ Friend Module Ui
         Return f
     End Function
 
+    ''' <summary>
+    ''' Opens the input window, enters the example and presses 選定.
+    ''' </summary>
+    Friend Function SelectExample() As frmInput
+        Dim f As frmInput = OpenInput()
+        Fill(f, Example)
+        Dismiss(f.cmdResult)
+        Return f
+    End Function
+
     Friend Sub Fill(ByVal f As frmInput, ByVal values() As String)
         For i As Integer = 0 To values.Length - 1
             f.txtInput(i).Text = values(i)
