@@ -1209,7 +1209,7 @@ Partial Class frmResult1
         '
         Me.lblLimitS.AutoSize = True
         Me.lblLimitS.Font = New System.Drawing.Font("ＭＳ ゴシック", 8.25!)
-        Me.lblLimitS.Location = New System.Drawing.Point(589, 370)
+        Me.lblLimitS.Location = New System.Drawing.Point(575, 370)
         Me.lblLimitS.Name = "lblLimitS"
         Me.lblLimitS.Size = New System.Drawing.Size(65, 12)
         Me.lblLimitS.TabIndex = 115

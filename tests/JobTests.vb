@@ -135,6 +135,12 @@ Public Class JobTests
                    Assert.True(SensCheck(0, 4))
                    Assert.True(r.rect_shp4.Visible)
                    Assert.False(r.lblName4.Font.Strikeout)
+                   ' TM310/340: the longer S range "7 ≦ S ≦ 100" stays inside the form, right of Vr's.
+                   f.opController1.Checked = True
+                   Ui.Dismiss(f.cmdResult)
+                   r = ZenviVo.My.MyProject.Forms.frmResult1
+                   Assert.EndsWith("100", r.lblLimitS.Text)
+                   Assert.True(r.lblLimitS.Left > r.lblLimitVr.Right And r.lblLimitS.Right <= r.ClientSize.Width)
                End Sub)
     End Sub
 
