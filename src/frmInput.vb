@@ -204,7 +204,6 @@ Public Class frmInput
         '追 120921 start -------------------------------------------------------
         'cf. 描画する前に、α、β、γの制限に引っかかる場合は処理をしない様に修正.
         '--------------------------------------------------------------------------------
-        Call ImageDraw(False)
         '--------------------------------------------------------------------------------
         Dim tmp As Double = (g_InData.alpha - g_InData.beta) / 2 - g_InData.gamma
         Do While tmp >= 360 : tmp = tmp - 360 : Loop
@@ -239,6 +238,7 @@ Public Class frmInput
                 Exit Sub
             End If
         End If
+        Call ImageDraw(False)
         '追 120921 end - -------------------------------------------------------
     End Sub
 
@@ -288,7 +288,9 @@ Public Class frmInput
         With Picture1
             ' Each call draws on a new bitmap the size of Picture1 (300 × 300 in the designer), so
             ' nothing from the previous drawing remains.
+            Dim oldImage As Image = .Image
             .Image = New Bitmap(.Width, .Height)
+            If oldImage IsNot Nothing Then oldImage.Dispose()
 
             MyG = Graphics.FromImage(.Image)
         End With
@@ -596,6 +598,7 @@ Public Class frmInput
         myPen4.Dispose()
         myPen2.Dispose()
         MyBrush.Dispose()
+        MyFont.Dispose()
         MyG.Dispose()
         '追 120921end---------------------------------------------------------------------------------
 

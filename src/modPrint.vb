@@ -638,7 +638,7 @@ L0:
 
         Prt.DrawWidth = 2
         Prt.Line(xLeft + 10, 4.5, xLeft + 10, T2)
-        Prt.Line(xLeft + 21.5, 4.5, xLeft + 22, T2)
+        Prt.Line(xLeft + 21.5, 4.5, xLeft + 21.5, T2)
         Prt.Line(xLeft + 42, 4.5, xLeft + 42, T2)
         Prt.Line(xLeft + 56, 4.5, xLeft + 56, T2)
         Prt.Line(xLeft + 68, 4.5, xLeft + 68, T2)
