@@ -49,9 +49,9 @@ Partial Class frmInput
     Friend WithEvents txtOrderNo As System.Windows.Forms.TextBox
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents txtFNmame As System.Windows.Forms.TextBox
+    Friend WithEvents txtFName As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents frFurclum As System.Windows.Forms.GroupBox
+    Friend WithEvents frFulcrum As System.Windows.Forms.GroupBox
     Friend WithEvents opFulcrum0 As System.Windows.Forms.RadioButton
     Friend WithEvents opFulcrum1 As System.Windows.Forms.RadioButton
     Friend WithEvents lblTitle4 As System.Windows.Forms.Label
@@ -148,9 +148,9 @@ Partial Class frmInput
         Me.txtOrderNo = New System.Windows.Forms.TextBox()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
-        Me.txtFNmame = New System.Windows.Forms.TextBox()
+        Me.txtFName = New System.Windows.Forms.TextBox()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.frFurclum = New System.Windows.Forms.GroupBox()
+        Me.frFulcrum = New System.Windows.Forms.GroupBox()
         Me.opFulcrum0 = New System.Windows.Forms.RadioButton()
         Me.opFulcrum1 = New System.Windows.Forms.RadioButton()
         Me.lblTitle4 = New System.Windows.Forms.Label()
@@ -176,7 +176,7 @@ Partial Class frmInput
         Me.frMethod2.SuspendLayout()
         Me.frMethod1.SuspendLayout()
         Me.frType.SuspendLayout()
-        Me.frFurclum.SuspendLayout()
+        Me.frFulcrum.SuspendLayout()
         Me.SuspendLayout()
         '
         'cmdExplanation
@@ -735,15 +735,15 @@ Partial Class frmInput
         Me.Label2.TabIndex = 57
         Me.Label2.Text = "殿"
         '
-        'txtFNmame
+        'txtFName
         '
-        Me.txtFNmame.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.txtFNmame.Location = New System.Drawing.Point(114, 5)
-        Me.txtFNmame.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
-        Me.txtFNmame.Name = "txtFNmame"
-        Me.txtFNmame.Size = New System.Drawing.Size(181, 22)
-        Me.txtFNmame.TabIndex = 56
-        Me.txtFNmame.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.txtFName.Font = New System.Drawing.Font("ＭＳ Ｐゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.txtFName.Location = New System.Drawing.Point(114, 5)
+        Me.txtFName.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        Me.txtFName.Name = "txtFName"
+        Me.txtFName.Size = New System.Drawing.Size(181, 22)
+        Me.txtFName.TabIndex = 56
+        Me.txtFName.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'Label1
         '
@@ -757,18 +757,18 @@ Partial Class frmInput
         Me.Label1.TabIndex = 55
         Me.Label1.Text = "客    先"
         '
-        'frFurclum
+        'frFulcrum
         '
-        Me.frFurclum.Controls.Add(Me.opFulcrum0)
-        Me.frFurclum.Controls.Add(Me.opFulcrum1)
-        Me.frFurclum.Location = New System.Drawing.Point(184, 76)
-        Me.frFurclum.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
-        Me.frFurclum.Name = "frFurclum"
-        Me.frFurclum.Padding = New System.Windows.Forms.Padding(4, 3, 4, 3)
-        Me.frFurclum.Size = New System.Drawing.Size(115, 66)
-        Me.frFurclum.TabIndex = 69
-        Me.frFurclum.TabStop = False
-        Me.frFurclum.Text = "支点"
+        Me.frFulcrum.Controls.Add(Me.opFulcrum0)
+        Me.frFulcrum.Controls.Add(Me.opFulcrum1)
+        Me.frFulcrum.Location = New System.Drawing.Point(184, 76)
+        Me.frFulcrum.Margin = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        Me.frFulcrum.Name = "frFulcrum"
+        Me.frFulcrum.Padding = New System.Windows.Forms.Padding(4, 3, 4, 3)
+        Me.frFulcrum.Size = New System.Drawing.Size(115, 66)
+        Me.frFulcrum.TabIndex = 69
+        Me.frFulcrum.TabStop = False
+        Me.frFulcrum.Text = "支点"
         '
         'opFulcrum0
         '
@@ -1018,9 +1018,9 @@ Partial Class frmInput
         Me.Controls.Add(Me.txtOrderNo)
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.txtFNmame)
+        Me.Controls.Add(Me.txtFName)
         Me.Controls.Add(Me.Label1)
-        Me.Controls.Add(Me.frFurclum)
+        Me.Controls.Add(Me.frFulcrum)
         Me.Controls.Add(Me.lblTitle4)
         Me.Controls.Add(Me.lblTani3)
         Me.Controls.Add(Me.txtInput3)
@@ -1053,8 +1053,8 @@ Partial Class frmInput
         Me.frMethod1.PerformLayout()
         Me.frType.ResumeLayout(False)
         Me.frType.PerformLayout()
-        Me.frFurclum.ResumeLayout(False)
-        Me.frFurclum.PerformLayout()
+        Me.frFulcrum.ResumeLayout(False)
+        Me.frFulcrum.PerformLayout()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

@@ -73,7 +73,7 @@ Module modPrint
         strMojiretsu = My.Resources.res_print_003
 
         Prt.Write(strMojiretsu, SPC(2))
-        strDate = frmInput.txtFNmame.Text
+        strDate = frmInput.txtFName.Text
 
         Prt.FontBold = True
         iMessageWid = 1 / 3 * Prt.TextHeight(strMojiretsu)
@@ -168,7 +168,7 @@ Module modPrint
         Prt.Line(iMessageVar, Prt.CurrentY, iTestWid, Prt.CurrentY)
 
         '-------  Fulcrum  -----
-        strMojiretsu = frmInput.frFurclum.Text
+        strMojiretsu = frmInput.frFulcrum.Text
         If frmInput.opFulcrum(0).Checked = True Then
             strDate = My.Resources.res_print_013
         Else
