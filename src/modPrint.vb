@@ -869,21 +869,21 @@ L0:
 
         On Error GoTo L0
 
-        Dim ImageD As Double
+        Dim PI180 As Double
         ' Converts degrees to radians for every Sin, Cos and arc angle below.
-        ImageD = g_PI / 180
+        PI180 = g_PI / 180
 
         Dim alpha As Integer
         Dim beta As Integer
-        Dim gmma As Integer
+        Dim gamma As Integer
 
         Dim Prt As PowerPacks.Printing.Compatibility.VB6.Printer = ap_printer
 
         alpha = g_InData.alpha
         beta = g_InData.beta
-        gmma = g_InData.gamma
+        gamma = g_InData.gamma
 
-        Dim kiriL As Double = g_InData.L
+        Dim L As Double = g_InData.L
 
         Const p_im1 As Integer = 80
         Const p_im2 As Integer = 20
@@ -905,9 +905,8 @@ L0:
         Prt.CurrentX = Prt.ScaleWidth / 2
         Prt.CurrentY = 12
 
-        ' ScaleMode receives a plain number. GraphicsUnit.Millimeter is 6, the same value as the
-        ' VB6 millimetre scale, so every coordinate below is in millimetres.
-        Prt.ScaleMode = GraphicsUnit.Millimeter
+        ' Every coordinate below is in millimetres.
+        Prt.ScaleMode = VB6.ScaleModeConstants.vbMillimeters
 
         ' Negative ScaleLeft and ScaleTop make the anchor point the new (0, 0).
         Prt.ScaleLeft = -Prt.CurrentX
@@ -921,85 +920,85 @@ L0:
         Prt.ScaleTop = Prt.ScaleTop - p_im1 / 2
 
         Prt.DrawWidth = 2
-        Dim row_Kaku As Double
-        Dim row_kure As Double
-        Dim row_Xmax As Double
-        Dim row_Ymax As Double
+        Dim yEnd As Double
+        Dim xEnd As Double
+        Dim xStart As Double
+        Dim yStart As Double
         If g_InData.fulcrum = 0 Then
-            ' Each point is an offset a along the turned axis and b across it, rotated by gmma: x
-            ' = a·sin + b·cos, y = a·cos − b·sin. With gmma 0 this segment runs at y = 24 from x =
+            ' Each point is an offset a along the turned axis and b across it, rotated by gamma: x
+            ' = a·sin + b·cos, y = a·cos − b·sin. With gamma 0 this segment runs at y = 24 from x =
             ' 7 to x = 11, because y grows down the page.
-            row_Xmax = (p_im2 + p_rod1) * Math.Sin(gmma * ImageD) + (p_sumL * Math.Cos(gmma * ImageD))
-            row_Ymax = (p_im2 + p_rod1) * Math.Cos(gmma * ImageD) - (p_sumL * Math.Sin(gmma * ImageD))
-            row_kure = ((p_im2 + p_rod1) * Math.Sin(gmma * ImageD) + ((p_sumL + p_martW) * Math.Cos(gmma * ImageD)))
-            row_Kaku = (p_im2 + p_rod1) * Math.Cos(gmma * ImageD) - ((p_sumL + p_martW) * Math.Sin(gmma * ImageD))
-            Prt.Line(row_Xmax, row_Ymax, row_kure, row_Kaku)
+            xStart = (p_im2 + p_rod1) * Math.Sin(gamma * PI180) + (p_sumL * Math.Cos(gamma * PI180))
+            yStart = (p_im2 + p_rod1) * Math.Cos(gamma * PI180) - (p_sumL * Math.Sin(gamma * PI180))
+            xEnd = ((p_im2 + p_rod1) * Math.Sin(gamma * PI180) + ((p_sumL + p_martW) * Math.Cos(gamma * PI180)))
+            yEnd = (p_im2 + p_rod1) * Math.Cos(gamma * PI180) - ((p_sumL + p_martW) * Math.Sin(gamma * PI180))
+            Prt.Line(xStart, yStart, xEnd, yEnd)
 
 
-            row_Xmax = (p_im2 + p_kiri3) * Math.Sin(gmma * ImageD) + (p_kiri2 * Math.Cos(gmma * ImageD))
-            row_Ymax = (p_im2 + p_kiri3) * Math.Cos(gmma * ImageD) - (p_kiri2 * Math.Sin(gmma * ImageD))
-            row_kure = ((p_im2 + p_kiri3 + p_martW) * Math.Sin(gmma * ImageD) + (p_kiri2 * Math.Cos(gmma * ImageD)))
-            row_Kaku = (p_im2 + p_kiri3 + p_martW) * Math.Cos(gmma * ImageD) - (p_kiri2 * Math.Sin(gmma * ImageD))
-            Prt.Line(row_Xmax, row_Ymax, row_kure, row_Kaku)
+            xStart = (p_im2 + p_kiri3) * Math.Sin(gamma * PI180) + (p_kiri2 * Math.Cos(gamma * PI180))
+            yStart = (p_im2 + p_kiri3) * Math.Cos(gamma * PI180) - (p_kiri2 * Math.Sin(gamma * PI180))
+            xEnd = ((p_im2 + p_kiri3 + p_martW) * Math.Sin(gamma * PI180) + (p_kiri2 * Math.Cos(gamma * PI180)))
+            yEnd = (p_im2 + p_kiri3 + p_martW) * Math.Cos(gamma * PI180) - (p_kiri2 * Math.Sin(gamma * PI180))
+            Prt.Line(xStart, yStart, xEnd, yEnd)
 
         Else
-            ' Negating gmma and flipping the sign of the across-offsets draws the exact left–right
-            ' mirror (x → −x) of the fulcrum 0 parts. kiriL is negated so the circle offset below
+            ' Negating gamma and flipping the sign of the across-offsets draws the exact left–right
+            ' mirror (x → −x) of the fulcrum 0 parts. L is negated so the circle offset below
             ' mirrors too.
-            gmma = -1 * gmma
-            kiriL = -1 * kiriL
+            gamma = -1 * gamma
+            L = -1 * L
 
-            row_Xmax = (p_im2 + p_rod1) * Math.Sin(gmma * ImageD) - (p_sumL * Math.Cos(gmma * ImageD))
-            row_Ymax = (p_im2 + p_rod1) * Math.Cos(gmma * ImageD) + (p_sumL * Math.Sin(gmma * ImageD))
-            row_kure = ((p_im2 + p_rod1) * Math.Sin(gmma * ImageD) - ((p_sumL + p_martW) * Math.Cos(gmma * ImageD)))
-            row_Kaku = (p_im2 + p_rod1) * Math.Cos(gmma * ImageD) + ((p_sumL + p_martW) * Math.Sin(gmma * ImageD))
-            Prt.Line(row_Xmax, row_Ymax, row_kure, row_Kaku)
+            xStart = (p_im2 + p_rod1) * Math.Sin(gamma * PI180) - (p_sumL * Math.Cos(gamma * PI180))
+            yStart = (p_im2 + p_rod1) * Math.Cos(gamma * PI180) + (p_sumL * Math.Sin(gamma * PI180))
+            xEnd = ((p_im2 + p_rod1) * Math.Sin(gamma * PI180) - ((p_sumL + p_martW) * Math.Cos(gamma * PI180)))
+            yEnd = (p_im2 + p_rod1) * Math.Cos(gamma * PI180) + ((p_sumL + p_martW) * Math.Sin(gamma * PI180))
+            Prt.Line(xStart, yStart, xEnd, yEnd)
 
 
-            row_Xmax = (p_im2 + p_kiri3) * Math.Sin(gmma * ImageD) - (p_kiri2 * Math.Cos(gmma * ImageD))
-            row_Ymax = (p_im2 + p_kiri3) * Math.Cos(gmma * ImageD) + (p_kiri2 * Math.Sin(gmma * ImageD))
-            row_kure = ((p_im2 + p_kiri3 + p_martW) * Math.Sin(gmma * ImageD) - (p_kiri2 * Math.Cos(gmma * ImageD)))
-            row_Kaku = (p_im2 + p_kiri3 + p_martW) * Math.Cos(gmma * ImageD) + (p_kiri2 * Math.Sin(gmma * ImageD))
-            Prt.Line(row_Xmax, row_Ymax, row_kure, row_Kaku)
+            xStart = (p_im2 + p_kiri3) * Math.Sin(gamma * PI180) - (p_kiri2 * Math.Cos(gamma * PI180))
+            yStart = (p_im2 + p_kiri3) * Math.Cos(gamma * PI180) + (p_kiri2 * Math.Sin(gamma * PI180))
+            xEnd = ((p_im2 + p_kiri3 + p_martW) * Math.Sin(gamma * PI180) - (p_kiri2 * Math.Cos(gamma * PI180)))
+            yEnd = (p_im2 + p_kiri3 + p_martW) * Math.Cos(gamma * PI180) + (p_kiri2 * Math.Sin(gamma * PI180))
+            Prt.Line(xStart, yStart, xEnd, yEnd)
 
         End If
 
         Prt.DrawWidth = 4
-        row_Xmax = (p_im2) * Math.Sin(gmma * ImageD) - (p_im2_w / 2 * Math.Cos(gmma * ImageD))
-        row_Ymax = (p_im2) * Math.Cos(gmma * ImageD) + (p_im2_w / 2 * Math.Sin(gmma * ImageD))
-        row_kure = (((p_im2)) * Math.Sin(gmma * ImageD) + (p_im2_w / 2 * Math.Cos(gmma * ImageD)))
-        row_Kaku = (p_im2) * Math.Cos(gmma * ImageD) - (p_im2_w / 2 * Math.Sin(gmma * ImageD))
-        Prt.Line(row_Xmax, row_Ymax, row_kure, row_Kaku)
+        xStart = (p_im2) * Math.Sin(gamma * PI180) - (p_im2_w / 2 * Math.Cos(gamma * PI180))
+        yStart = (p_im2) * Math.Cos(gamma * PI180) + (p_im2_w / 2 * Math.Sin(gamma * PI180))
+        xEnd = (((p_im2)) * Math.Sin(gamma * PI180) + (p_im2_w / 2 * Math.Cos(gamma * PI180)))
+        yEnd = (p_im2) * Math.Cos(gamma * PI180) - (p_im2_w / 2 * Math.Sin(gamma * PI180))
+        Prt.Line(xStart, yStart, xEnd, yEnd)
 
-        row_Xmax = (p_im2 + p_mem1) * Math.Sin(gmma * ImageD) - (p_im2_w / 2 * Math.Cos(gmma * ImageD))
-        row_Ymax = (p_im2 + p_mem1) * Math.Cos(gmma * ImageD) + (p_im2_w / 2 * Math.Sin(gmma * ImageD))
-        row_kure = (((p_im2 + p_mem1)) * Math.Sin(gmma * ImageD) + (p_im2_w / 2 * Math.Cos(gmma * ImageD)))
-        row_Kaku = (p_im2 + p_mem1) * Math.Cos(gmma * ImageD) - (p_im2_w / 2 * Math.Sin(gmma * ImageD))
-        Prt.Line(row_Xmax, row_Ymax, row_kure, row_Kaku)
+        xStart = (p_im2 + p_mem1) * Math.Sin(gamma * PI180) - (p_im2_w / 2 * Math.Cos(gamma * PI180))
+        yStart = (p_im2 + p_mem1) * Math.Cos(gamma * PI180) + (p_im2_w / 2 * Math.Sin(gamma * PI180))
+        xEnd = (((p_im2 + p_mem1)) * Math.Sin(gamma * PI180) + (p_im2_w / 2 * Math.Cos(gamma * PI180)))
+        yEnd = (p_im2 + p_mem1) * Math.Cos(gamma * PI180) - (p_im2_w / 2 * Math.Sin(gamma * PI180))
+        Prt.Line(xStart, yStart, xEnd, yEnd)
 
 
-        row_Xmax = (p_im2) * Math.Sin(gmma * ImageD) - (p_im2_w / 2 * Math.Cos(gmma * ImageD))
-        row_Ymax = (p_im2) * Math.Cos(gmma * ImageD) + (p_im2_w / 2 * Math.Sin(gmma * ImageD))
-        row_kure = (((p_im2 + p_mem1)) * Math.Sin(gmma * ImageD) - (p_im2_w / 2 * Math.Cos(gmma * ImageD)))
-        row_Kaku = (p_im2 + p_mem1) * Math.Cos(gmma * ImageD) + (p_im2_w / 2 * Math.Sin(gmma * ImageD))
-        Prt.Line(row_Xmax, row_Ymax, row_kure, row_Kaku)
+        xStart = (p_im2) * Math.Sin(gamma * PI180) - (p_im2_w / 2 * Math.Cos(gamma * PI180))
+        yStart = (p_im2) * Math.Cos(gamma * PI180) + (p_im2_w / 2 * Math.Sin(gamma * PI180))
+        xEnd = (((p_im2 + p_mem1)) * Math.Sin(gamma * PI180) - (p_im2_w / 2 * Math.Cos(gamma * PI180)))
+        yEnd = (p_im2 + p_mem1) * Math.Cos(gamma * PI180) + (p_im2_w / 2 * Math.Sin(gamma * PI180))
+        Prt.Line(xStart, yStart, xEnd, yEnd)
 
-        row_Xmax = (p_im2) * Math.Sin(gmma * ImageD) + (p_im2_w / 2 * Math.Cos(gmma * ImageD))
-        row_Ymax = (p_im2) * Math.Cos(gmma * ImageD) - (p_im2_w / 2 * Math.Sin(gmma * ImageD))
-        row_kure = (((p_im2 + p_mem1)) * Math.Sin(gmma * ImageD) + (p_im2_w / 2 * Math.Cos(gmma * ImageD)))
-        row_Kaku = (p_im2 + p_mem1) * Math.Cos(gmma * ImageD) - (p_im2_w / 2 * Math.Sin(gmma * ImageD))
-        Prt.Line(row_Xmax, row_Ymax, row_kure, row_Kaku)
+        xStart = (p_im2) * Math.Sin(gamma * PI180) + (p_im2_w / 2 * Math.Cos(gamma * PI180))
+        yStart = (p_im2) * Math.Cos(gamma * PI180) - (p_im2_w / 2 * Math.Sin(gamma * PI180))
+        xEnd = (((p_im2 + p_mem1)) * Math.Sin(gamma * PI180) + (p_im2_w / 2 * Math.Cos(gamma * PI180)))
+        yEnd = (p_im2 + p_mem1) * Math.Cos(gamma * PI180) - (p_im2_w / 2 * Math.Sin(gamma * PI180))
+        Prt.Line(xStart, yStart, xEnd, yEnd)
 
-        row_Xmax = (p_im2 + p_mem1) * Math.Sin(gmma * ImageD) - ((p_im2_w / 2 + 6) * Math.Cos(gmma * ImageD))
-        row_Ymax = (p_im2 + p_mem1) * Math.Cos(gmma * ImageD) + ((p_im2_w / 2 + 6) * Math.Sin(gmma * ImageD))
-        row_kure = (((p_im2 + p_mem1)) * Math.Sin(gmma * ImageD) + ((p_im2_w / 2 + 6) * Math.Cos(gmma * ImageD)))
-        row_Kaku = (p_im2 + p_mem1) * Math.Cos(gmma * ImageD) - ((p_im2_w / 2 + 6) * Math.Sin(gmma * ImageD))
-        Prt.Line(row_Xmax, row_Ymax, row_kure, row_Kaku)
+        xStart = (p_im2 + p_mem1) * Math.Sin(gamma * PI180) - ((p_im2_w / 2 + 6) * Math.Cos(gamma * PI180))
+        yStart = (p_im2 + p_mem1) * Math.Cos(gamma * PI180) + ((p_im2_w / 2 + 6) * Math.Sin(gamma * PI180))
+        xEnd = (((p_im2 + p_mem1)) * Math.Sin(gamma * PI180) + ((p_im2_w / 2 + 6) * Math.Cos(gamma * PI180)))
+        yEnd = (p_im2 + p_mem1) * Math.Cos(gamma * PI180) - ((p_im2_w / 2 + 6) * Math.Sin(gamma * PI180))
+        Prt.Line(xStart, yStart, xEnd, yEnd)
 
         Dim x1, y1 As Integer
         Dim T2 As Double
 
-        T2 = 0.5 * kiriL
+        T2 = 0.5 * L
         ' The circle centre moves along the turned axis by half of L, clamped to ±10 mm. For
         ' example, L = 30 gives 15, which is clipped to 10, and a mirrored L of 8 gives −4.
         Const p_imL As Double = 10
@@ -1007,34 +1006,34 @@ L0:
         If T2 < p_imL * -1 Then T2 = p_imL * -1
 
         ' x1 and y1 are Integer, so the centre offset is rounded to whole millimetres.
-        x1 = (-T2 * Math.Cos(gmma * ImageD))
-        y1 = (T2 * Math.Sin(gmma * ImageD))
+        x1 = (-T2 * Math.Cos(gamma * PI180))
+        y1 = (T2 * Math.Sin(gamma * PI180))
 
 
         Prt.Circle(x1, y1, p_mem1)
         Prt.DrawWidth = 1
         Prt.DrawStyle = 1   '//---vbdash
 
-        row_Xmax = x1     '//---CurrentX
-        row_Ymax = -p_im1 / 2
-        row_kure = x1   '//---CurrentX
-        row_Kaku = (p_im1 / 2)
+        xStart = x1     '//---CurrentX
+        yStart = -p_im1 / 2
+        xEnd = x1   '//---CurrentX
+        yEnd = (p_im1 / 2)
 
         Prt.Line(x1, -p_im1 / 2, x1, p_im1 / 2)
 
-        row_Xmax = (-40 * Math.Cos(gmma * ImageD))
-        row_Ymax = (40 * Math.Sin(gmma * ImageD))
-        row_kure = ((40) * Math.Cos(gmma * ImageD))
-        row_Kaku = -40 * Math.Sin(gmma * ImageD)
+        xStart = (-40 * Math.Cos(gamma * PI180))
+        yStart = (40 * Math.Sin(gamma * PI180))
+        xEnd = ((40) * Math.Cos(gamma * PI180))
+        yEnd = -40 * Math.Sin(gamma * PI180)
 
-        Prt.Line(row_Xmax, row_Ymax, row_kure, row_Kaku)
+        Prt.Line(xStart, yStart, xEnd, yEnd)
         Prt.DrawStyle = 3
 
-        row_Xmax = (-40 * Math.Sin(gmma * ImageD))
-        row_Ymax = (-40 * Math.Cos(gmma * ImageD))
-        row_kure = ((40) * Math.Sin(gmma * ImageD))
-        row_Kaku = 40 * Math.Cos(gmma * ImageD)
-        Prt.Line(row_Xmax, row_Ymax, row_kure, row_Kaku)
+        xStart = (-40 * Math.Sin(gamma * PI180))
+        yStart = (-40 * Math.Cos(gamma * PI180))
+        xEnd = ((40) * Math.Sin(gamma * PI180))
+        yEnd = 40 * Math.Cos(gamma * PI180)
+        Prt.Line(xStart, yStart, xEnd, yEnd)
 
         ' Moves the origin onto the circle centre (x1, y1). Everything after this is drawn
         ' relative to that centre, not the frame centre.
@@ -1043,104 +1042,104 @@ L0:
 
         Prt.DrawStyle = 1
 
-        row_Xmax = (-40 * Math.Sin(gmma * ImageD))
-        row_Ymax = (-40 * Math.Cos(gmma * ImageD))
-        row_kure = ((40) * Math.Sin(gmma * ImageD))
-        row_Kaku = 40 * Math.Cos(gmma * ImageD)
-        Prt.Line(row_Xmax, row_Ymax, row_kure, row_Kaku)
+        xStart = (-40 * Math.Sin(gamma * PI180))
+        yStart = (-40 * Math.Cos(gamma * PI180))
+        xEnd = ((40) * Math.Sin(gamma * PI180))
+        yEnd = 40 * Math.Cos(gamma * PI180)
+        Prt.Line(xStart, yStart, xEnd, yEnd)
 
         Prt.DrawStyle = 0
 
         Const lenS1 As Integer = 20
         Const LenS2 As Integer = 18
         Const LenS3 As Integer = 3
-        Dim kaku_temp1, kaku_temp2 As Integer
+        Dim wR, wL As Integer
 
         Prt.DrawWidth = 4
         ' With the other fulcrum, alpha and beta swap sides so the legs follow the mirrored
         ' sketch.
         If g_InData.fulcrum = 0 Then
-            kaku_temp1 = alpha
-            kaku_temp2 = beta
+            wR = alpha
+            wL = beta
         Else
-            kaku_temp1 = beta
-            kaku_temp2 = alpha
+            wR = beta
+            wL = alpha
         End If
         ' Both legs start on the radius 10 circle and run 20 mm. The 18 mm arrow along half the
         ' angle difference points up (negative y) when alpha + beta is at least 180, and down
         ' otherwise. Equal alpha and beta give an arrow straight up to (0, −18) in this branch.
         If ((alpha + beta) >= 180) Then
 
-            row_Xmax = (-p_mem1) * Math.Cos(kaku_temp1 * ImageD)
-            row_Ymax = p_mem1 * Math.Sin(kaku_temp1 * ImageD)
-            row_kure = row_Xmax + ((lenS1) * Math.Sin(kaku_temp1 * ImageD))
-            row_Kaku = row_Ymax + ((lenS1) * Math.Cos(kaku_temp1 * ImageD))
-            Prt.Line(row_Xmax, row_Ymax, row_kure, row_Kaku)
+            xStart = (-p_mem1) * Math.Cos(wR * PI180)
+            yStart = p_mem1 * Math.Sin(wR * PI180)
+            xEnd = xStart + ((lenS1) * Math.Sin(wR * PI180))
+            yEnd = yStart + ((lenS1) * Math.Cos(wR * PI180))
+            Prt.Line(xStart, yStart, xEnd, yEnd)
 
-            row_Xmax = ((p_mem1) * Math.Cos(kaku_temp2 * ImageD))
-            row_Ymax = p_mem1 * Math.Sin(kaku_temp2 * ImageD)
-            row_kure = row_Xmax - ((lenS1) * Math.Sin(kaku_temp2 * ImageD))
-            row_Kaku = row_Ymax + ((lenS1) * Math.Cos(kaku_temp2 * ImageD))
-            Prt.Line(row_Xmax, row_Ymax, row_kure, row_Kaku)
+            xStart = ((p_mem1) * Math.Cos(wL * PI180))
+            yStart = p_mem1 * Math.Sin(wL * PI180)
+            xEnd = xStart - ((lenS1) * Math.Sin(wL * PI180))
+            yEnd = yStart + ((lenS1) * Math.Cos(wL * PI180))
+            Prt.Line(xStart, yStart, xEnd, yEnd)
 
 
-            row_Xmax = 0
-            row_Ymax = 0
-            row_kure = -1 * LenS2 * Math.Sin((kaku_temp1 - kaku_temp2) / 2 * ImageD)
-            row_Kaku = -1 * LenS2 * Math.Cos((kaku_temp1 - kaku_temp2) / 2 * ImageD)
-            Prt.Line(row_Xmax, row_Ymax, row_kure, row_Kaku)
+            xStart = 0
+            yStart = 0
+            xEnd = -1 * LenS2 * Math.Sin((wR - wL) / 2 * PI180)
+            yEnd = -1 * LenS2 * Math.Cos((wR - wL) / 2 * PI180)
+            Prt.Line(xStart, yStart, xEnd, yEnd)
 
-            row_Xmax = row_kure
-            row_Ymax = row_Kaku
+            xStart = xEnd
+            yStart = yEnd
             ' Arrowhead strokes are 3 mm long, at 45° either side of the shaft.
-            row_kure = row_Xmax - (1 * LenS3 * Math.Sin(((0 - ((kaku_temp1 - kaku_temp2))) / 2 + 45) * ImageD))
-            row_Kaku = row_Ymax + (LenS3 * Math.Cos(((0 - ((kaku_temp1 - kaku_temp2))) / 2 + 45) * ImageD))
-            Prt.Line(row_Xmax, row_Ymax, row_kure, row_Kaku)
+            xEnd = xStart - (1 * LenS3 * Math.Sin(((0 - ((wR - wL))) / 2 + 45) * PI180))
+            yEnd = yStart + (LenS3 * Math.Cos(((0 - ((wR - wL))) / 2 + 45) * PI180))
+            Prt.Line(xStart, yStart, xEnd, yEnd)
 
-            row_kure = row_Xmax + LenS3 * Math.Sin(((((kaku_temp1 - kaku_temp2))) / 2 + 45) * ImageD)
-            row_Kaku = row_Ymax + LenS3 * Math.Cos(((((kaku_temp1 - kaku_temp2))) / 2 + 45) * ImageD)
-            Prt.Line(row_Xmax, row_Ymax, row_kure, row_Kaku)
+            xEnd = xStart + LenS3 * Math.Sin(((((wR - wL))) / 2 + 45) * PI180)
+            yEnd = yStart + LenS3 * Math.Cos(((((wR - wL))) / 2 + 45) * PI180)
+            Prt.Line(xStart, yStart, xEnd, yEnd)
         Else
-            row_Xmax = (p_mem1) * Math.Cos(kaku_temp1 * ImageD)
-            row_Ymax = -1 * p_mem1 * Math.Sin(kaku_temp1 * ImageD)
-            row_kure = row_Xmax + ((lenS1) * Math.Sin(kaku_temp1 * ImageD))
-            row_Kaku = row_Ymax + ((lenS1) * Math.Cos(kaku_temp1 * ImageD))
-            Prt.Line(row_Xmax, row_Ymax, row_kure, row_Kaku)
+            xStart = (p_mem1) * Math.Cos(wR * PI180)
+            yStart = -1 * p_mem1 * Math.Sin(wR * PI180)
+            xEnd = xStart + ((lenS1) * Math.Sin(wR * PI180))
+            yEnd = yStart + ((lenS1) * Math.Cos(wR * PI180))
+            Prt.Line(xStart, yStart, xEnd, yEnd)
 
-            row_Xmax = (-1 * p_mem1) * Math.Cos(kaku_temp2 * ImageD)
-            row_Ymax = (-1 * p_mem1) * Math.Sin(kaku_temp2 * ImageD)
-            row_kure = row_Xmax - ((lenS1) * Math.Sin(kaku_temp2 * ImageD))
-            row_Kaku = row_Ymax + ((lenS1) * Math.Cos(kaku_temp2 * ImageD))
-            Prt.Line(row_Xmax, row_Ymax, row_kure, row_Kaku)
+            xStart = (-1 * p_mem1) * Math.Cos(wL * PI180)
+            yStart = (-1 * p_mem1) * Math.Sin(wL * PI180)
+            xEnd = xStart - ((lenS1) * Math.Sin(wL * PI180))
+            yEnd = yStart + ((lenS1) * Math.Cos(wL * PI180))
+            Prt.Line(xStart, yStart, xEnd, yEnd)
 
 
-            row_Xmax = 0
-            row_Ymax = 0
-            row_kure = 1 * LenS2 * Math.Sin(((kaku_temp1 - kaku_temp2)) / 2 * ImageD)
-            row_Kaku = LenS2 * Math.Cos(((kaku_temp1 - kaku_temp2)) / 2 * ImageD)
-            Prt.Line(row_Xmax, row_Ymax, row_kure, row_Kaku)
+            xStart = 0
+            yStart = 0
+            xEnd = 1 * LenS2 * Math.Sin(((wR - wL)) / 2 * PI180)
+            yEnd = LenS2 * Math.Cos(((wR - wL)) / 2 * PI180)
+            Prt.Line(xStart, yStart, xEnd, yEnd)
 
-            row_Xmax = row_kure
-            row_Ymax = row_Kaku
-            row_kure = row_Xmax - (LenS3 * Math.Sin((((kaku_temp1 - kaku_temp2)) / 2 + 45) * ImageD))
-            row_Kaku = row_Ymax - (LenS3 * Math.Cos((((kaku_temp1 - kaku_temp2)) / 2 + 45) * ImageD))
-            Prt.Line(row_Xmax, row_Ymax, row_kure, row_Kaku)
+            xStart = xEnd
+            yStart = yEnd
+            xEnd = xStart - (LenS3 * Math.Sin((((wR - wL)) / 2 + 45) * PI180))
+            yEnd = yStart - (LenS3 * Math.Cos((((wR - wL)) / 2 + 45) * PI180))
+            Prt.Line(xStart, yStart, xEnd, yEnd)
 
-            row_kure = row_Xmax + (LenS3 * Math.Sin(((0 - (kaku_temp1 - kaku_temp2)) / 2 + 45) * ImageD))
-            row_Kaku = row_Ymax - (LenS3 * Math.Cos(((0 - (kaku_temp1 - kaku_temp2)) / 2 + 45) * ImageD))
-            Prt.Line(row_Xmax, row_Ymax, row_kure, row_Kaku)
+            xEnd = xStart + (LenS3 * Math.Sin(((0 - (wR - wL)) / 2 + 45) * PI180))
+            yEnd = yStart - (LenS3 * Math.Cos(((0 - (wR - wL)) / 2 + 45) * PI180))
+            Prt.Line(xStart, yStart, xEnd, yEnd)
 
         End If
 
         '//---LCM add offset
-        While gmma >= 360
-            ' This loop and the next one bring gmma into 0 to 359, so every Mod 360 below yields
-            ' an arc angle between 0 and 2π. For example, gmma −30 becomes 330, and (180 + 330)
+        While gamma >= 360
+            ' This loop and the next one bring gamma into 0 to 359, so every Mod 360 below yields
+            ' an arc angle between 0 and 2π. For example, gamma −30 becomes 330, and (180 + 330)
             ' Mod 360 = 150.
-            gmma -= 360
+            gamma -= 360
         End While
-        While gmma < 0
-            gmma += 360
+        While gamma < 0
+            gamma += 360
         End While
 
         Prt.DrawWidth = 1
@@ -1148,23 +1147,23 @@ L0:
 
         ' Two concentric dotted arcs (radius 26 and 24) mark one quarter turn each. Fulcrum 0
         ' marks the quarters starting at 180° and 0°, the other fulcrum those starting at 270° and
-        ' 90°, all turned by gmma.
+        ' 90°, all turned by gamma.
         If g_InData.fulcrum = 0 Then
             '//--- with sega
-            Prt.Circle(0, 0, p_arcR1, 0, ((180 + gmma) Mod 360) * ImageD, ((270 + gmma) Mod 360) * ImageD)
-            Prt.Circle(0, 0, p_arcR2, 0, ((180 + gmma) Mod 360) * ImageD, ((270 + gmma) Mod 360) * ImageD)
+            Prt.Circle(0, 0, p_arcR1, 0, ((180 + gamma) Mod 360) * PI180, ((270 + gamma) Mod 360) * PI180)
+            Prt.Circle(0, 0, p_arcR2, 0, ((180 + gamma) Mod 360) * PI180, ((270 + gamma) Mod 360) * PI180)
 
             '//--- without sega
-            Prt.Circle(0, 0, p_arcR1, 0, ((0 + gmma) Mod 360) * ImageD, ((90 + gmma) Mod 360) * ImageD)
-            Prt.Circle(0, 0, p_arcR2, 0, ((0 + gmma) Mod 360) * ImageD, ((90 + gmma) Mod 360) * ImageD)
+            Prt.Circle(0, 0, p_arcR1, 0, ((0 + gamma) Mod 360) * PI180, ((90 + gamma) Mod 360) * PI180)
+            Prt.Circle(0, 0, p_arcR2, 0, ((0 + gamma) Mod 360) * PI180, ((90 + gamma) Mod 360) * PI180)
         Else
-            ' With gmma 0 the end angle (360 + 0) Mod 360 is 0, so this quarter runs from 270° to
+            ' With gamma 0 the end angle (360 + 0) Mod 360 is 0, so this quarter runs from 270° to
             ' 0°.
-            Prt.Circle(0, 0, p_arcR1, 0, ((270 + gmma) Mod 360) * ImageD, ((360 + gmma) Mod 360) * ImageD)
-            Prt.Circle(0, 0, p_arcR2, 0, ((270 + gmma) Mod 360) * ImageD, ((360 + gmma) Mod 360) * ImageD)
+            Prt.Circle(0, 0, p_arcR1, 0, ((270 + gamma) Mod 360) * PI180, ((360 + gamma) Mod 360) * PI180)
+            Prt.Circle(0, 0, p_arcR2, 0, ((270 + gamma) Mod 360) * PI180, ((360 + gamma) Mod 360) * PI180)
 
-            Prt.Circle(0, 0, p_arcR1, 0, ((90 + gmma) Mod 360) * ImageD, ((180 + gmma) Mod 360) * ImageD)
-            Prt.Circle(0, 0, p_arcR2, 0, ((90 + gmma) Mod 360) * ImageD, ((180 + gmma) Mod 360) * ImageD)
+            Prt.Circle(0, 0, p_arcR1, 0, ((90 + gamma) Mod 360) * PI180, ((180 + gamma) Mod 360) * PI180)
+            Prt.Circle(0, 0, p_arcR2, 0, ((90 + gamma) Mod 360) * PI180, ((180 + gamma) Mod 360) * PI180)
 
         End If
         ' Scale mode, origin and the dotted DrawStyle stay as set here; only the local reference
