@@ -21,13 +21,13 @@ Module modPrint
         strOpeName = "PL-0100.V-040"
 
         Dim strMojiretsu As String
-        Dim strDate As String
-        Dim iMessageVar As Integer
+        Dim strValue As String
+        Dim lineLeft As Integer
         Dim iMessageWid As Double
-        Dim iTestWid As Integer
+        Dim lineRight As Integer
         Dim T2 As Single
-        Dim MysngIMax As Integer
-        Dim MysngJMax As Integer
+        Dim lastRow As Integer
+        Dim rowCount As Integer
 
         Prt.FontName = My.Resources.res_print_font
         Prt.FontSize = 16
@@ -42,12 +42,12 @@ Module modPrint
         Prt.Print(strMojiretsu)
 
         Prt.FontBold = False
-        iMessageVar = xLeft
-        iTestWid = Prt.ScaleWidth - xLeft
+        lineLeft = xLeft
+        lineRight = Prt.ScaleWidth - xLeft
 
         Prt.DrawWidth = 4
         ' Print has advanced CurrentY to the next row, so the rule sits under the title.
-        Prt.Line(iMessageVar, Prt.CurrentY, iTestWid, Prt.CurrentY)
+        Prt.Line(lineLeft, Prt.CurrentY, lineRight, Prt.CurrentY)
 
         Prt.FontSize = 9
         Prt.CurrentX = xLeft + My.Resources.res_print_offset_001
@@ -73,13 +73,13 @@ Module modPrint
         strMojiretsu = My.Resources.res_print_003
 
         Prt.Write(strMojiretsu, SPC(2))
-        strDate = frmInput.txtFName.Text
+        strValue = frmInput.txtFName.Text
 
         Prt.FontBold = True
         iMessageWid = 1 / 3 * Prt.TextHeight(strMojiretsu)
         Prt.CurrentY = Prt.CurrentY - 0
         Prt.FontSize = My.Resources.res_print_font_size_customer
-        Prt.Write(strDate)
+        Prt.Write(strValue)
         Prt.CurrentY = Prt.CurrentY + 0
 
         '---designation
@@ -89,36 +89,36 @@ Module modPrint
         Prt.Write(SPC(2), My.Resources.res_print_004)
 
         strMojiretsu = My.Resources.res_print_005
-        strDate = frmInput.txtOrderNo.Text
+        strValue = frmInput.txtOrderNo.Text
         ' Right-aligns the label, one space and the order number against the right margin, with 2
         ' units of slack.
-        Prt.CurrentX = Prt.ScaleWidth - xLeft - Prt.TextWidth(strMojiretsu) - Prt.TextWidth(strDate) - 2
-        Prt.Print(strMojiretsu, SPC(1), strDate)
+        Prt.CurrentX = Prt.ScaleWidth - xLeft - Prt.TextWidth(strMojiretsu) - Prt.TextWidth(strValue) - 2
+        Prt.Print(strMojiretsu, SPC(1), strValue)
 
-        Prt.Line(iMessageVar, Prt.CurrentY, iTestWid, Prt.CurrentY)
+        Prt.Line(lineLeft, Prt.CurrentY, lineRight, Prt.CurrentY)
 
         '---Responsibility, Date
         strMojiretsu = My.Resources.res_print_006
-        strDate = frmInput.txtMName.Text
+        strValue = frmInput.txtMName.Text
         Prt.CurrentX = xLeft
         Prt.CurrentY = 8
 
-        Prt.Write(strMojiretsu, SPC(2), strDate)
+        Prt.Write(strMojiretsu, SPC(2), strValue)
 
         strMojiretsu = My.Resources.res_print_007
-        strDate = frmInput.txtDate.Text
+        strValue = frmInput.txtDate.Text
         Prt.CurrentX = Prt.ScaleWidth / 2 - Prt.TextWidth(strMojiretsu)
-        Prt.Write(strMojiretsu, SPC(2), strDate)
+        Prt.Write(strMojiretsu, SPC(2), strValue)
 
         strMojiretsu = My.Resources.res_print_008
-        strDate = frmInput.txtName.Text
+        strValue = frmInput.txtName.Text
         ' The extra 3 units cover the two spaces from SPC(2) plus slack, so the name ends inside
         ' the right margin.
-        iMessageWid = Prt.TextWidth(strMojiretsu) + Prt.TextWidth(strDate) + 3
+        iMessageWid = Prt.TextWidth(strMojiretsu) + Prt.TextWidth(strValue) + 3
         Prt.CurrentX = Prt.ScaleWidth - iMessageWid - xLeft
-        Prt.Print(strMojiretsu, SPC(2), strDate)
+        Prt.Print(strMojiretsu, SPC(2), strValue)
 
-        Prt.Line(iMessageVar, Prt.CurrentY, iTestWid, Prt.CurrentY)
+        Prt.Line(lineLeft, Prt.CurrentY, lineRight, Prt.CurrentY)
 
         '------------------
 
@@ -134,53 +134,53 @@ Module modPrint
 
         '----
 
-        iTestWid = Prt.ScaleWidth / 2 - 5
+        lineRight = Prt.ScaleWidth / 2 - 5
         Dim Ups As Integer
         Ups = 5
         Prt.FontSize = My.Resources.res_print_font_size_type
-        iMessageVar = xLeft
-        iTestWid = Prt.ScaleWidth / 2 - Ups
+        lineLeft = xLeft
+        lineRight = Prt.ScaleWidth / 2 - Ups
 
         Prt.DrawWidth = 1
 
 
         '-------  Sensor-Type  -----
-        iMessageVar = xLeft
+        lineLeft = xLeft
 
 
         strMojiretsu = frmInput.frType.Text
         ' Only types 0, 1 and 2 have a label. Type 2 also shortens both tables by one row.
         Select Case g_Type
             Case 0
-                strDate = My.Resources.res_print_011
+                strValue = My.Resources.res_print_011
             Case 1
-                strDate = My.Resources.res_print_012
+                strValue = My.Resources.res_print_012
             Case 2
-                strDate = My.Resources.res_print_053
+                strValue = My.Resources.res_print_053
         End Select
         Prt.CurrentX = xLeft
         Prt.CurrentY = 12
         Prt.Write(strMojiretsu)
         ' Values right-align against half the page width minus Ups, the right edge of the
         ' left-hand parameter column.
-        Prt.CurrentX = Prt.ScaleWidth / 2 - Prt.TextWidth(strDate) - Ups
-        Prt.Print(strDate)
-        Prt.Line(iMessageVar, Prt.CurrentY, iTestWid, Prt.CurrentY)
+        Prt.CurrentX = Prt.ScaleWidth / 2 - Prt.TextWidth(strValue) - Ups
+        Prt.Print(strValue)
+        Prt.Line(lineLeft, Prt.CurrentY, lineRight, Prt.CurrentY)
 
         '-------  Fulcrum  -----
         strMojiretsu = frmInput.frFulcrum.Text
         If frmInput.opFulcrum(0).Checked = True Then
-            strDate = My.Resources.res_print_013
+            strValue = My.Resources.res_print_013
         Else
-            strDate = My.Resources.res_print_014
+            strValue = My.Resources.res_print_014
         End If
 
         Prt.CurrentX = xLeft
         Prt.CurrentY = Prt.CurrentY + 1 / 2
         Prt.Write(strMojiretsu)
-        Prt.CurrentX = Prt.ScaleWidth / 2 - Prt.TextWidth(strDate) - Ups
-        Prt.Print(strDate)
-        Prt.Line(iMessageVar, Prt.CurrentY, iTestWid, Prt.CurrentY)
+        Prt.CurrentX = Prt.ScaleWidth / 2 - Prt.TextWidth(strValue) - Ups
+        Prt.Print(strValue)
+        Prt.Line(lineLeft, Prt.CurrentY, lineRight, Prt.CurrentY)
 
         '-----------DATA------------
 
@@ -191,57 +191,57 @@ Module modPrint
             Prt.CurrentY = Prt.CurrentY + 1 / 2
             Prt.Write(frmInput.lblTitle(i).Text)
             strMojiretsu = frmInput.txtInput(i).Text
-            strDate = frmInput.lblTani(i).Text
+            strValue = frmInput.lblTani(i).Text
             Prt.CurrentX = Prt.ScaleWidth / 2 - Prt.TextWidth(strMojiretsu) - 13
             Prt.Write(strMojiretsu)
-            Prt.CurrentX = Prt.ScaleWidth / 2 - Prt.TextWidth(strDate) - Ups
-            Prt.Print(strDate)
-            iMessageVar = xLeft
-            iTestWid = Prt.ScaleWidth / 2 - Ups
-            Prt.Line(iMessageVar, Prt.CurrentY, iTestWid, Prt.CurrentY)
+            Prt.CurrentX = Prt.ScaleWidth / 2 - Prt.TextWidth(strValue) - Ups
+            Prt.Print(strValue)
+            lineLeft = xLeft
+            lineRight = Prt.ScaleWidth / 2 - Ups
+            Prt.Line(lineLeft, Prt.CurrentY, lineRight, Prt.CurrentY)
         Next
 
         '-----------Calculation Method------------
         strMojiretsu = frmInput.frMethod1.Text
         ' Method values 0 to 3 each have their own label; any other value prints res_print_019.
         If g_InData.method = 0 Then
-            strDate = My.Resources.res_print_015
+            strValue = My.Resources.res_print_015
         ElseIf g_InData.method = 1 Then
-            strDate = My.Resources.res_print_016
+            strValue = My.Resources.res_print_016
         ElseIf g_InData.method = 2 Then
-            strDate = My.Resources.res_print_017
+            strValue = My.Resources.res_print_017
         ElseIf g_InData.method = 3 Then
-            strDate = My.Resources.res_print_018
+            strValue = My.Resources.res_print_018
         Else
-            strDate = My.Resources.res_print_019
+            strValue = My.Resources.res_print_019
         End If
 
         Prt.CurrentX = xLeft
         Prt.CurrentY = Prt.CurrentY + 1 / 2
         Prt.Write(strMojiretsu)
-        Prt.CurrentX = Prt.ScaleWidth / 2 - Prt.TextWidth(strDate) - Ups
-        Prt.Print(strDate)
-        iMessageVar = xLeft
-        iTestWid = Prt.ScaleWidth / 2 - Ups
-        Prt.Line(iMessageVar, Prt.CurrentY, iTestWid, Prt.CurrentY)
+        Prt.CurrentX = Prt.ScaleWidth / 2 - Prt.TextWidth(strValue) - Ups
+        Prt.Print(strValue)
+        lineLeft = xLeft
+        lineRight = Prt.ScaleWidth / 2 - Ups
+        Prt.Line(lineLeft, Prt.CurrentY, lineRight, Prt.CurrentY)
 
         '-----------Controller------------
         strMojiretsu = frmInput.frController.Text
         ' Only controller 1 prints the text of option 1; every other value prints option 0.
         If g_InData.controller = 1 Then
-            strDate = frmInput.opController(1).Text
+            strValue = frmInput.opController(1).Text
         Else
-            strDate = frmInput.opController(0).Text
+            strValue = frmInput.opController(0).Text
         End If
 
         Prt.CurrentX = xLeft
         Prt.CurrentY = Prt.CurrentY + 1 / 2
         Prt.Write(strMojiretsu)
-        Prt.CurrentX = Prt.ScaleWidth / 2 - Prt.TextWidth(strDate) - Ups
-        Prt.Print(strDate)
-        iMessageVar = xLeft
-        iTestWid = Prt.ScaleWidth / 2 - Ups
-        Prt.Line(iMessageVar, Prt.CurrentY, iTestWid, Prt.CurrentY)
+        Prt.CurrentX = Prt.ScaleWidth / 2 - Prt.TextWidth(strValue) - Ups
+        Prt.Print(strValue)
+        lineLeft = xLeft
+        lineRight = Prt.ScaleWidth / 2 - Ups
+        Prt.Line(lineLeft, Prt.CurrentY, lineRight, Prt.CurrentY)
 
         '---Analysis  hint ---
         Prt.FontSize = 16
@@ -297,11 +297,11 @@ Module modPrint
 
         Prt.DrawWidth = 2
         Prt.Line(xLeft + 10, 38.5, xLeft + 80, 38.5)
-        MysngIMax = 8
+        lastRow = 8
         If g_Type = 2 Then
-            MysngIMax = 7
+            lastRow = 7
         End If
-        For i As Integer = 0 To MysngIMax
+        For i As Integer = 0 To lastRow
             ' Draws the top line of every row, from 41.5 to 57.5 for nine rows. The bottom edge of
             ' the last row is the frame itself.
             Prt.Line(xLeft, 41.5 + i * 2, (xLeft + 80), 41.5 + i * 2)
@@ -396,16 +396,16 @@ Module modPrint
         '-------------------------------------------------------
         'Slider sensitivity, 300MM and Brake
 
-        MysngJMax = 9
-        ' Type 2 has one sensor fewer. This count must agree with MysngIMax and the type 2 offsets
+        rowCount = 9
+        ' Type 2 has one sensor fewer. This count must agree with lastRow and the type 2 offsets
         ' of T2, and SensName, g_Ft and the other per-sensor arrays need at least this many
         ' entries.
         If g_Type = 2 Then
-            MysngJMax = 8
+            rowCount = 8
         End If
 
         '------------------------ data -----------------------------------
-        For j As Integer = 0 To MysngJMax - 1
+        For j As Integer = 0 To rowCount - 1
             Prt.CurrentY = 42 + j * 2
 
             ' Str gives a leading space for positive numbers and Right keeps only the last digit,
@@ -422,64 +422,64 @@ Module modPrint
                 ' values get one decimal in 6 characters. For example, 12.3 kgf prints "  12.3",
                 ' or "  121" as N. Right drops the leading digits of anything wider than its
                 ' field.
-                strDate = Right("    " & Format(g_Ft(j) * 9.8, "0"), 5)
+                strValue = Right("    " & Format(g_Ft(j) * 9.8, "0"), 5)
             Else
-                strDate = Right("   " & Format(g_Ft(j), "0.0"), 6)
+                strValue = Right("   " & Format(g_Ft(j), "0.0"), 6)
             End If
 
-            Prt.Write(strDate)
+            Prt.Write(strValue)
 
             '--- Fr
             Prt.CurrentX = xLeft + 19
             If g_Tani = 1 Then
-                strDate = Right("    " & Format(g_Fr(j) * 9.8, "0"), 5)
+                strValue = Right("    " & Format(g_Fr(j) * 9.8, "0"), 5)
             Else
-                strDate = Right("   " & Format(g_Fr(j), "0.0"), 6)
+                strValue = Right("   " & Format(g_Fr(j), "0.0"), 6)
             End If
-            Prt.Write(strDate)
+            Prt.Write(strValue)
 
             '--- P0
             Prt.CurrentX = xLeft + 27
             If g_Tani = 1 Then
-                strDate = Right("    " & Format(g_P(j) * 9.8, "0"), 5)
+                strValue = Right("    " & Format(g_P(j) * 9.8, "0"), 5)
             Else
-                strDate = Right("   " & Format(g_P(j), "0.0"), 6)
+                strValue = Right("   " & Format(g_P(j), "0.0"), 6)
             End If
-            Prt.Write(strDate)
+            Prt.Write(strValue)
 
             Prt.CurrentX = xLeft + 35
             ' Displacements print with two decimals in 5 characters, so values of 100 or more lose
             ' their leading digits.
-            strDate = Right(" " & Format(g_Zt(j), "0.00"), 5)
-            Prt.Write(strDate)
+            strValue = Right(" " & Format(g_Zt(j), "0.00"), 5)
+            Prt.Write(strValue)
 
             Prt.CurrentX = xLeft + 42
-            strDate = Right(" " & Format(g_Zr(j), "0.00"), 5)
-            Prt.Write(strDate)
+            strValue = Right(" " & Format(g_Zr(j), "0.00"), 5)
+            Prt.Write(strValue)
 
             Prt.CurrentX = xLeft + 49
-            strDate = Right(" " & Format(g_Zs(j), "0.00"), 5)
-            Prt.Write(strDate)
+            strValue = Right(" " & Format(g_Zs(j), "0.00"), 5)
+            Prt.Write(strValue)
 
             Prt.CurrentX = xLeft + 56
             ' The stored value is divided by 1000 and printed with three decimals, so 2500 prints
             ' "2.500". The limit note below uses the same scaling for g_Limit_Vr_Max.
-            strDate = Right(" " & Format(g_Vt(j) / 1000, "0.000"), 6)
-            Prt.Write(strDate)
+            strValue = Right(" " & Format(g_Vt(j) / 1000, "0.000"), 6)
+            Prt.Write(strValue)
 
             Prt.CurrentX = xLeft + 64
-            strDate = Right(" " & Format(g_Vr(j) / 1000, "0.000"), 6)
-            Prt.Write(strDate)
+            strValue = Right(" " & Format(g_Vr(j) / 1000, "0.000"), 6)
+            Prt.Write(strValue)
 
             Prt.CurrentX = xLeft + 73
-            strDate = Right("  " & Format(g_S(j), "0.0"), 5)
-            Prt.Write(strDate)
+            strValue = Right("  " & Format(g_S(j), "0.0"), 5)
+            Prt.Write(strValue)
 
         Next
 
         '---------------------------------------------------------------
         '-------------------- draw for line x --------------------------
-        For i As Integer = 0 To (MysngJMax - 1)
+        For i As Integer = 0 To (rowCount - 1)
             Dim T1 As Double
             ' Equals 41.5 + i × 2, the top edge of row i, matching the grid lines drawn above.
             T1 = 25 + (41.5 - 25) + i * 2
@@ -656,14 +656,14 @@ L0:
 
 
         Prt.DrawWidth = 2
-        Dim MysngIMax As Integer
-        MysngIMax = 8
+        Dim lastRow As Integer
+        lastRow = 8
         If (g_Type = 2) Then
-            MysngIMax = 7
+            lastRow = 7
         End If
         ' Draws the top line of every row, 9.5 to 25.5 for nine rows; the frame closes the last
         ' row.
-        For i As Integer = 0 To MysngIMax
+        For i As Integer = 0 To lastRow
             Prt.Line(xLeft, 9.5 + i * 2, (xLeft + 77), 9.5 + (i) * 2)
         Next
 
@@ -728,14 +728,14 @@ L0:
         Prt.FontSize = My.Resources.res_print_font_size_title
 
 
-        Dim MysngJMax As Integer
-        MysngJMax = 9
+        Dim rowCount As Integer
+        rowCount = 9
 
         If (g_Type = 2) Then
-            MysngJMax = 8
+            rowCount = 8
         End If
 
-        For j As Integer = 0 To MysngJMax - 1
+        For j As Integer = 0 To rowCount - 1
 
             Prt.CurrentY = 42 + j * 2
             strMojiretsu = Right(Str(j + 1), 1) & " " & g_SensData(g_Type).SensName(j)
@@ -800,7 +800,7 @@ L0:
         '-----------------------------
         ' Draw each kind
 
-        For i As Integer = 0 To (MysngJMax - 1)
+        For i As Integer = 0 To (rowCount - 1)
             Dim T1 As Double
             ' Equals the top edge of row i, matching the grid lines.
             T1 = 9.5 + i * 2
