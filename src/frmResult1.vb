@@ -86,7 +86,7 @@ Public Class frmResult1
             lblVr(i).Text = Format(g_Vr(i) / 1000, "0.000")
             lblS(i).Text = Format(g_S(i), "0.0")
 
-            ' The rated load is halved for method 3, as rf_value in PrtResult1.
+            ' The rated load is halved for method 3.
             Dim rf_value As Double = g_SensData(g_Type).rf(i)
             If g_InData.method = 3 Then rf_value = rf_value / 2
 

@@ -76,16 +76,12 @@ Module modPrint
         strValue = frmInput.txtFName.Text
 
         Prt.FontBold = True
-        iMessageWid = 1 / 3 * Prt.TextHeight(strMojiretsu)
-        Prt.CurrentY = Prt.CurrentY - 0
         Prt.FontSize = My.Resources.res_print_font_size_customer
         Prt.Write(strValue)
-        Prt.CurrentY = Prt.CurrentY + 0
 
         '---designation
         Prt.FontBold = False
         Prt.FontSize = My.Resources.res_print_font_size_customer
-        Prt.CurrentY = Prt.CurrentY - 0
         Prt.Write(SPC(2), My.Resources.res_print_004)
 
         strMojiretsu = My.Resources.res_print_005
@@ -406,7 +402,6 @@ Module modPrint
 
         '------------------------ data -----------------------------------
         For j As Integer = 0 To rowCount - 1
-            Prt.CurrentY = 42 + j * 2
 
             ' Str gives a leading space for positive numbers and Right keeps only the last digit,
             ' so row numbers are single digits; a tenth row would print "0".
@@ -481,8 +476,8 @@ Module modPrint
         '-------------------- draw for line x --------------------------
         For i As Integer = 0 To (rowCount - 1)
             Dim T1 As Double
-            ' Equals 41.5 + i × 2, the top edge of row i, matching the grid lines drawn above.
-            T1 = 25 + (41.5 - 25) + i * 2
+            ' The top edge of row i, matching the grid lines drawn above.
+            T1 = 41.5 + i * 2
 
             '//--- Rf check
             If SensCheckSub(0, i, 4) = False Then
@@ -508,11 +503,6 @@ Module modPrint
             End If
 
             '-----
-            Dim rf_value As Double
-            rf_value = g_SensData(g_Type).rf(i)
-            If (g_InData.method = 3) Then
-                rf_value = rf_value / 2
-            End If
             If SensCheckSub(0, i, 2) = False Then
                 Prt.Line(xLeft + 2, T1, xLeft + 9, T1 + 2)
                 Prt.Line(xLeft + 2, T1 + 2, xLeft + 9, T1)
@@ -590,7 +580,6 @@ L0:
         Dim strMojiretsu As String
         Dim iMessageWid As Double
         Prt.FontName = My.Resources.res_print_font
-        Prt.FontSize = My.Resources.res_print_font_size_customer
         Prt.DrawStyle = 0  'vbSolid
 
         Prt.FontSize = 16
@@ -737,7 +726,6 @@ L0:
 
         For j As Integer = 0 To rowCount - 1
 
-            Prt.CurrentY = 42 + j * 2
             strMojiretsu = Right(Str(j + 1), 1) & " " & g_SensData(g_Type).SensName(j)
             Prt.CurrentX = xLeft + 1
             ' Text rows on this sheet start at 10, inside the bands that begin at 9.5 + j × 2.
@@ -804,10 +792,6 @@ L0:
             Dim T1 As Double
             ' Equals the top edge of row i, matching the grid lines.
             T1 = 9.5 + i * 2
-            Dim F4, F5 As Double
-            F4 = 0
-            F5 = 0
-            If g_F2(i) <> 0 Then F4 = (g_F1(i)) / g_F2(i)
             '//--- F2 check
             If SensCheckSub(1, i, 3) = False Then
                 ' Crosses out the F1/F2 ratio cell (columns 42 to 49) of a failed row. Item 4
@@ -816,7 +800,6 @@ L0:
                 Prt.Line(xLeft + 42, T1 + 2, xLeft + 49, T1)
             End If
 
-            If g_F3(i) <> 0 Then F5 = g_F1(i) / g_F3(i)
             '//--- F3(i) check
             If SensCheckSub(1, i, 4) = False Then
                 Prt.Line(xLeft + 49, T1, xLeft + 56, T1 + 2)
@@ -1013,11 +996,6 @@ L0:
         Prt.Circle(x1, y1, p_mem1)
         Prt.DrawWidth = 1
         Prt.DrawStyle = 1   '//---vbdash
-
-        xStart = x1     '//---CurrentX
-        yStart = -p_im1 / 2
-        xEnd = x1   '//---CurrentX
-        yEnd = (p_im1 / 2)
 
         Prt.Line(x1, -p_im1 / 2, x1, p_im1 / 2)
 
