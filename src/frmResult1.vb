@@ -34,20 +34,20 @@ Public Class frmResult1
             lblS(i) = CType(Me.Controls.Item("lblS_" + i.ToString), Label)
         Next i
 
-        Dim mMeteNum As Integer, mKnightFlg As Boolean
-        mMeteNum = 9
-        mKnightFlg = True
+        Dim mRowCount As Integer, mRow8Visible As Boolean
+        mRowCount = 9
+        mRow8Visible = True
         ' Type 2 has only eight sensors, so row 8 is hidden and left out of both loops.
         If g_Type = 2 Then
-            mMeteNum = 8
-            mKnightFlg = False
+            mRowCount = 8
+            mRow8Visible = False
         End If
 
         i = 8
         For Each lbl As Label In New Label() {lblName(i), lblFt(i), lblFr(i), lblP(i), lblZt(i), lblZr(i), lblZs(i), lblVt(i), lblVr(i), lblS(i)}
-            lbl.Visible = mKnightFlg
+            lbl.Visible = mRow8Visible
         Next
-        rect_shp(i).Visible = mKnightFlg
+        rect_shp(i).Visible = mRow8Visible
 
         ' Shown at the top of the screen, above frmResult2, which is centred.
         Me.Left = (Screen.PrimaryScreen.Bounds.Width - Me.Width) / 2
@@ -66,7 +66,7 @@ Public Class frmResult1
         lblLimitVr.Text = My.Resources.res_check_001 & Format(g_Limit_Vr_Max / 1000, "0.000")
         lblLimitS.Text = Format(g_Limit_S_Min, "0") & My.Resources.res_check_002 & Format(g_Limit_S_Max, "0")
 
-        For i = 0 To mMeteNum - 1
+        For i = 0 To mRowCount - 1
             ' All checks are reset to pass before the tests, so any single failed check clears the
             ' row.
             SensCheck(0, i) = True
@@ -99,7 +99,7 @@ Public Class frmResult1
             CheckCell(i, 8, lblS(i), g_S(i) < g_Limit_S_Min Or g_S(i) > g_Limit_S_Max)
         Next i
         ' The red frame shows only for rows that passed every check.
-        For i = 0 To mMeteNum - 1
+        For i = 0 To mRowCount - 1
             rect_shp(i).Visible = SensCheck(0, i)
         Next i
     End Sub

@@ -1,7 +1,7 @@
 Imports Microsoft.VisualBasic.PowerPacks
 
 Public Class frmResult2
-    Private lblTani(3) As Label, lblName(9) As Label, lblF1(9) As Label, lblF2(9) As Label, lblF3(9) As Label, LblF1F2(9) As Label, lblF1F3(9) As Label, lblPE(9) As Label, lblPB(9) As Label
+    Private lblTani(3) As Label, lblName(9) As Label, lblF1(9) As Label, lblF2(9) As Label, lblF3(9) As Label, lblF1F2(9) As Label, lblF1F3(9) As Label, lblPE(9) As Label, lblPB(9) As Label
     Private rect_shp(9) As RectangleShape
 
 
@@ -20,41 +20,36 @@ Public Class frmResult2
             lblF1(i) = CType(Me.Controls.Item("lblF1_" + i.ToString), Label)
             lblF2(i) = CType(Me.Controls.Item("lblF2_" + i.ToString), Label)
             lblF3(i) = CType(Me.Controls.Item("lblF3_" + i.ToString), Label)
-            ' The Controls indexer matches names case-insensitively, so "LblF1F2_" still finds the
-            ' designer's lblF1F2_ labels.
-            LblF1F2(i) = CType(Me.Controls.Item("LblF1F2_" + i.ToString), Label)
-            lblF1F3(i) = CType(Me.Controls.Item("LblF1F3_" + i.ToString), Label)
+            lblF1F2(i) = CType(Me.Controls.Item("lblF1F2_" + i.ToString), Label)
+            lblF1F3(i) = CType(Me.Controls.Item("lblF1F3_" + i.ToString), Label)
             lblPE(i) = CType(Me.Controls.Item("lblE" + i.ToString), Label)
             lblPB(i) = CType(Me.Controls.Item("lblB" + i.ToString), Label)
         Next i
 
-        Dim mMeteNum As Integer, mKnightFlg As Boolean
-        mMeteNum = 9
-        mKnightFlg = True
+        Dim mRowCount As Integer, mRow8Visible As Boolean
+        mRowCount = 9
+        mRow8Visible = True
         ' Type 2 has only eight sensors, so row 8 is hidden and left out of both loops.
         If g_Type = 2 Then
-            mMeteNum = 8
-            mKnightFlg = False
+            mRowCount = 8
+            mRow8Visible = False
         End If
 
         i = 8
-        lblName(i).Visible = mKnightFlg
-        lblF1(i).Visible = mKnightFlg
-        lblF2(i).Visible = mKnightFlg
-        lblF3(i).Visible = mKnightFlg
-        LblF1F2(i).Visible = mKnightFlg
-        lblF1F3(i).Visible = mKnightFlg
-        lblPE(i).Visible = mKnightFlg
-        lblPB(i).Visible = mKnightFlg
-        rect_shp(i).Visible = mKnightFlg
+        lblName(i).Visible = mRow8Visible
+        lblF1(i).Visible = mRow8Visible
+        lblF2(i).Visible = mRow8Visible
+        lblF3(i).Visible = mRow8Visible
+        lblF1F2(i).Visible = mRow8Visible
+        lblF1F3(i).Visible = mRow8Visible
+        lblPE(i).Visible = mRow8Visible
+        lblPB(i).Visible = mRow8Visible
+        rect_shp(i).Visible = mRow8Visible
 
         Me.Left = (Screen.PrimaryScreen.Bounds.Width - Me.Width) / 2
         Me.Top = (Screen.PrimaryScreen.Bounds.Height - Me.Height) / 2
 
-        Dim mTani As Integer
-        mTani = g_Tani
-
-        For i = 0 To mMeteNum - 1
+        For i = 0 To mRowCount - 1
             ' All checks are reset to pass before the tests, so any single failed ratio clears the
             ' row.
             SensCheck(1, i) = True
@@ -62,14 +57,11 @@ Public Class frmResult2
                 SensCheckSub(1, i, j) = True
             Next
 
-            Dim mTmp As Integer, mStr As String
-            mTmp = i + 1
-            mStr = mTmp.ToString + " " + g_SensData(g_Type).SensName(i)
-            lblName(i).Text = mStr
+            lblName(i).Text = (i + 1).ToString + " " + g_SensData(g_Type).SensName(i)
             lblF1(i).Text = Format(g_F1(i), "0.0")
             lblF2(i).Text = Format(g_F2(i), "0.0")
             lblF3(i).Text = Format(g_F3(i), "0.0")
-            LblF1F2(i).Text = Format(g_F1(i) / g_F2(i), "0.00")
+            lblF1F2(i).Text = Format(g_F1(i) / g_F2(i), "0.00")
             lblF1F3(i).Text = Format(g_F1(i) / g_F3(i), "0.00")
             lblPE(i).Text = Format(g_E(i), "0.00")
             If g_Tani = 1 Then
@@ -81,7 +73,7 @@ Public Class frmResult2
             ' The tolerance shown on screen is F1/F2 < 0.7, so a ratio of exactly 0.7 fails (F1 =
             ' 70, F2 = 100 gives 0.70 and the cell is struck out).
             If g_F1(i) / g_F2(i) >= 0.7 Then
-                LblF1F2(i).Font = FontAfterStrikeout
+                lblF1F2(i).Font = FontAfterStrikeout
                 SensCheck(1, i) = False
                 ' Index 3 records an F1/F2 failure and index 4 an F1/F3 failure, so callers can
                 ' tell which check failed.
@@ -95,7 +87,7 @@ Public Class frmResult2
 
         Next i
         ' The red frame shows only for rows that passed both ratio checks.
-        For i = 0 To mMeteNum - 1
+        For i = 0 To mRowCount - 1
             rect_shp(i).Visible = SensCheck(1, i)
         Next i
     End Sub
