@@ -142,10 +142,8 @@ Public Class frmInput
         g_InData.alpha = L_CONST
         g_InData.beta = SENS_R
         g_InData.gamma = L_CONST
-        g_InData.L = 20
-        txtDate.Text = Format(Now, My.Resources.res_date_format)
-        ' This replaces the previous assignment, so the date is always formatted with the en-US
-        ' culture.
+        g_InData.L = L_CONST
+        ' The date is always formatted with the en-US culture.
         txtDate.Text = Now.ToString(My.Resources.res_date_format, System.Globalization.CultureInfo.CreateSpecificCulture("EN-US"))
         '中心点取得
         X0 = Ly.x1
@@ -158,12 +156,10 @@ Public Class frmInput
         Call ImageDraw(True)
     End Sub
 
-    '仮: 処理
     Private Sub frmInput_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
 
     End Sub
 
-    '仮: 処理
     Private Sub frmInput_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         '初期設定.
         If g_Init = False Then
@@ -325,14 +321,13 @@ Public Class frmInput
         MyG.DrawLine(myPen4, lnX1.x1, lnX1.y1, lnX1.x2, lnX1.y2)
         MyG.DrawLine(myPen4, lnX2.x1, lnX2.y1, lnX2.x2, lnX2.y2)
 
-        ' The roll offset is 20 × L, clamped to ±400, the same value as L_MAX. Example: L=15 gives
-        ' 300, while L=25 would give 500 and is cut to 400, so every L of 20 or more draws in the
-        ' same place.
+        ' The roll offset is 20 × L, clamped to ±L_MAX (400). Example: L=15 gives 300, while L=25
+        ' would give 500 and is cut to 400, so every L of 20 or more draws in the same place.
         x = 20 * L
-        If x > 400 Then
-            x = 400
-        ElseIf x < -400 Then
-            x = -400
+        If x > L_MAX Then
+            x = L_MAX
+        ElseIf x < -L_MAX Then
+            x = -L_MAX
         End If
 
         'cf. ロールの描写とそこからセンサブルまでの描写
@@ -617,8 +612,6 @@ Public Class frmInput
     ''' </summary>
     Private Sub cmdResult_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdResult.Click
         Dim I As Integer
-        Dim PI180 As Double
-        PI180 = g_PI / 180
         '型式取得
         g_Type = funcGetType()
         '検出方法取得
@@ -807,19 +800,19 @@ Public Class frmInput
     End Sub
 
     ''' <summary>
-    ''' Zt and Zr are Ft and Fr scaled by rs/k2, since rs * 1 / k2 is (rs*1)/k2. Example: rs=2,
-    ''' k2=4, Ft=10 gives Zt=5. A k2 of 0 gives Infinity.
+    ''' Zt and Zr are Ft and Fr scaled by rs/k2. Example: rs=2, k2=4, Ft=10 gives Zt=5. A k2 of 0
+    ''' gives Infinity.
     ''' </summary>
-    Private Sub GetZ(ByVal i)              'cf. f.s 算定
+    Private Sub GetZ(ByVal i As Integer)              'cf. f.s 算定
 
         Dim k2 As Double
         Dim rs As Double
         k2 = g_SensData(g_Type).k2(i)
         rs = g_SensData(g_Type).rs(i)
         'f.t
-        g_Zt(i) = rs * 1 / k2 * g_Ft(i)
+        g_Zt(i) = rs / k2 * g_Ft(i)
         'f.r
-        g_Zr(i) = rs * 1 / k2 * g_Fr(i)
+        g_Zr(i) = rs / k2 * g_Fr(i)
         'f.s
         g_Zs(i) = g_Zt(i) + g_Zr(i)
 
@@ -828,7 +821,7 @@ Public Class frmInput
     ''' <summary>
     ''' Vt and Vr are DT × r × F / k1. Example: DT=1, r=2, Ft=10, k1=4 gives 5. GetS reads only Vt.
     ''' </summary>
-    Private Sub GetV(ByVal i)              'cf. f.v 算定
+    Private Sub GetV(ByVal i As Integer)              'cf. f.v 算定
         Dim k1 As Double
         Dim r As Double
         Dim DT As Double
@@ -847,7 +840,7 @@ Public Class frmInput
     ''' first group and 200 for the second. This grouping differs from GetP's, where 3 and 4 go
     ''' together. A Vt of 0 gives Infinity.
     ''' </summary>
-    Private Sub GetS(ByVal i)              'cf. ラインスピード算定
+    Private Sub GetS(ByVal i As Integer)              'cf. ラインスピード算定
         If g_InData.method = 0 _
         Or g_InData.method = 1 _
         Or g_InData.method = 3 Then
@@ -861,7 +854,7 @@ Public Class frmInput
     ''' Computes the rotation frequency, natural frequency multiples, eccentricity term and g_PB for
     ''' entry i.
     ''' </summary>
-    Private Sub GetF(ByVal i)
+    Private Sub GetF(ByVal i As Integer)
         Dim rc As Double
         Dim yc As Double
         Dim k2 As Double
@@ -903,7 +896,7 @@ Public Class frmInput
     Private Sub opFulcrum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles opFulcrum0.Click, opFulcrum1.Click
         Dim buf As String
         Dim i As Integer
-        Dim fmhand As Integer
+        Dim newFulcrum As Integer
         For i = 3 To 5
             txtInput(i).ForeColor = Color.Black
         Next i
@@ -911,11 +904,11 @@ Public Class frmInput
             opFulcrum(i).ForeColor = Color.Black
         Next i
         If sender.Equals(Me.opFulcrum0) Then
-            fmhand = 0
+            newFulcrum = 0
         Else
-            fmhand = 1
+            newFulcrum = 1
         End If
-        If g_InData.fulcrum = fmhand Then
+        If g_InData.fulcrum = newFulcrum Then
             'changeFulcrumの場合は何もしない.
         Else
             buf = txtInput(3).Text
@@ -924,11 +917,10 @@ Public Class frmInput
             ' An empty γ stays empty. Any other text becomes the negated leading number that Val
             ' reads, so "12abc" becomes "-12".
             If (txtInput(5).Text <> "") Then
-                buf = txtInput(5).Text
-                txtInput(5).Text = -1 * Val(buf)
+                txtInput(5).Text = -1 * Val(txtInput(5).Text)
             End If
         End If
-        g_InData.fulcrum = fmhand
+        g_InData.fulcrum = newFulcrum
     End Sub
 
     ''' <summary>
